@@ -1,0 +1,56 @@
+Partial Class Frm_GenStatus_ALC404
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox_key_start As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_led_stop As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_led_autoRemoteStart As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox_status As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_value_remoteStartStatus As System.Windows.Forms.Label
+    Friend WithEvents Label_name_remoteStartStatus As System.Windows.Forms.Label
+    Friend WithEvents Label_name_engineStatus As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_alarm As System.Windows.Forms.GroupBox
+    Friend WithEvents ListBox_shutdownAlarm As System.Windows.Forms.ListBox
+    Friend WithEvents Label_warnAlarm As System.Windows.Forms.Label
+    Friend WithEvents ListBox_warnAlarm As System.Windows.Forms.ListBox
+    Friend WithEvents Label_shutdownAlarm As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_sensorInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_engineInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_value_speed As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_key_stop As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_led_manu As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_Output7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_name_Output7 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_systemStatus As System.Windows.Forms.GroupBox
+    Friend WithEvents Label_name_commonShutdown As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_runLed As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_stopMode As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_autoMode As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_manulMode As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_commonShutdown As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_commonAlarm As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_commonWarn As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_name_runLed As System.Windows.Forms.Label
+    Friend WithEvents Label_name_commonWarn As System.Windows.Forms.Label
+    Friend WithEvents Label_name_commonAlarm As System.Windows.Forms.Label
+    Friend WithEvents Label_name_stopMode As System.Windows.Forms.Label
+    Friend WithEvents Label_name_autoMode As System.Windows.Forms.Label
+    Friend WithEvents Label_name_manulMode As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_key_Sunset As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_key_ScheduledStart As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_key_remoteStart As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_key_lightOff As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_key_lightOn As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_led_autoSunsetStart As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_led_autoScheduledStart As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_value_lowBatVoltStart As System.Windows.Forms.Label
+    Friend WithEvents Label_name_lowBatVoltStart As System.Windows.Forms.Label
+    Friend WithEvents Label_name_totalLowBatVoltStartTime As System.Windows.Forms.Label
+    Friend WithEvents Label_value_totalLowBatVoltStartTime As System.Windows.Forms.Label
+    Friend WithEvents Label_name_tempRunTime As System.Windows.Forms.Label
+    Friend WithEvents Label_name_tempGenKwh As System.Windows.Forms.Label
+    Friend WithEvents Label_value_tempGenKwh As System.Windows.Forms.Label
+    Friend WithEvents Label_name_TotalGenKwh As System.Windows.Forms.Label
+    Friend WithEvents Label_value_TotalGenKwh As System.Windows.Forms.Label
+    Friend WithEvents Label_value_mainsStatus As System.Windows.Forms.Label
+    Friend WithEvents Label_name_mainsStatus As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,57 @@
+Partial Class Frm_Sensor1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel_warnSet As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_upperLimitWarn As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel_upperLimitWarn As System.Windows.Forms.Panel
+    Friend WithEvents NumericUpDown_upperLimitWarnDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_upperLimitWarnReturn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_upperLimitWarn_setVal As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label_range_upperLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents Label_value_upperLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents Label_range_upperLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents Label_value_upperLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents Label_range_upperLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_value_upperLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_unit_upperLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_upperLimitWarnDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents Label_unit_upperLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_upperLimitWarnReturn As System.Windows.Forms.TrackBar
+    Friend WithEvents Label_unit_upperLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_name_upperLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_upperLimitWarn_setVal As System.Windows.Forms.TrackBar
+    Friend WithEvents Label_name_upperLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents Label_name_upperLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_lowerLimitWarn As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel_lowerLimitWarn As System.Windows.Forms.Panel
+    Friend WithEvents NumericUpDown_lowerLimitWarnDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_lowerLimitWarnReturn As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_lowerLimitWarn_setVal As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label_range_lowerLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents Label_value_lowerLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents Label_range_lowerLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents Label_value_lowerLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents Label_range_lowerLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_value_lowerLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_unit_lowerLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_lowerLimitWarnDelay As System.Windows.Forms.TrackBar
+    Friend WithEvents Label_unit_lowerLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_lowerLimitWarnReturn As System.Windows.Forms.TrackBar
+    Friend WithEvents Label_unit_lowerLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_name_lowerLimitWarn_setVal As System.Windows.Forms.Label
+    Friend WithEvents TrackBar_lowerLimitWarn_setVal As System.Windows.Forms.TrackBar
+    Friend WithEvents Label_name_lowerLimitWarnReturn As System.Windows.Forms.Label
+    Friend WithEvents Label_name_lowerLimitWarnDelay As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox_lowerLimitShutdown As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel_lowerLimitShutdown As System.Windows.Forms.Panel
+    Friend WithEvents NumericUpDown_lowerLimitShutdownDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_lowerLimitShutdown_setVal As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label_range_lowerLimitShutdownDelay As System.Windows.Forms.Label
+    Friend WithEvents Label_value_lowerLimitShutdownDelay As System.Windows.Forms.Label
+    Friend WithEvents Label_range_lowerLimitShutdown_setVal As System.Windows.Forms.Label
+    Friend WithEvents Label_value_lowerLimitShutdown_setVal As System.Windows.Forms.Label
+End Class
