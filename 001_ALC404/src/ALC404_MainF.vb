@@ -306,12 +306,12 @@ Module ALC404_MainF
                     Next
                     ' The bits are tested in this order, so a warning wins over shutdown and trip
                     ' when several are set.
-                    If (BitDataN(BitData(0), 2)) Then
-                        NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.警告报警
+                    If (BitDataN(BitData(0), 1)) Then
+                        NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.警告
+                    ElseIf (BitDataN(BitData(0), 2)) Then
+                        NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.报警停机
                     ElseIf (BitDataN(BitData(0), 3)) Then
-                        NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.关机报警
-                    ElseIf (BitDataN(BitData(0), 1)) Then
-                        NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.跳闸报警
+                        NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.跳闸停机
                     Else
                         NorleNix.Common.AlarmType = NorleNix.Common._AlarmType.无报警
                     End If
@@ -1036,7 +1036,7 @@ Module ALC404_MainF
     ''' </summary>
     Public Sub RestoreInitPassword()
         IFWriteContrPassword = False
-        IndataConfig(5123) = InitConfig(5123)
+        IndataConfig(160) = InitConfig(160)
     End Sub
     ''' <summary>
     ''' Uses the same 9/0, 9/1, 10, 9/2 sequence as WritePicture at the given address, for

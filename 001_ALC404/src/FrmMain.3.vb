@@ -428,7 +428,7 @@ Partial Public Class FrmMain
             '工具条的面板状态
             With ToolStripStatusLabel_alarm
                 Select Case NorleNix.Common.AlarmType
-                    Case _AlarmType.Alarmstop '停机闪烁
+                    Case _AlarmType.报警停机 '停机闪烁
                         ' Toggling Visible on every tick makes the banner flash at the
                         ' TmrAlarm interval. The colours are red for a stop, purple for both
                         ' trip kinds, and yellow for a warning.
@@ -436,17 +436,17 @@ Partial Public Class FrmMain
                         .Text = Info(info_Text.停机报警)
                         .ForeColor = Color.White
                         .BackColor = Color.Red
-                    Case _AlarmType.Tripstop '跳闸停机闪烁
+                    Case _AlarmType.跳闸停机 '跳闸停机闪烁
                         If .Visible Then .Visible = False Else .Visible = True
                         .Text = Info(info_Text.跳闸停机)
                         .ForeColor = Color.White
                         .BackColor = Color.Purple
-                    Case _AlarmType.Warning '警告闪烁
+                    Case _AlarmType.警告 '警告闪烁
                         If .Visible Then .Visible = False Else .Visible = True
                         .Text = Info(info_Text.警告报警)
                         .ForeColor = Color.Black
                         .BackColor = Color.Yellow
-                    Case _AlarmType.NOTAlarm '跳闸不停机闪烁
+                    Case _AlarmType.不停机 '跳闸不停机闪烁
                         If .Visible Then .Visible = False Else .Visible = True
                         .Text = Info(info_Text.跳闸不停机)
                         .ForeColor = Color.White
@@ -548,7 +548,7 @@ Partial Public Class FrmMain
             ' this sequence and must be kept in step with it.
             fr.Close()
             InitValue(1) = 0
-            NorleNix.Common.Language = _Language.CN
+            NorleNix.Common.Language = _Language.简体中文
             Button_toolBox.Image = My.Resources.C_tools
             If LFlag = False Then
 
@@ -620,7 +620,7 @@ Partial Public Class FrmMain
             中文ToolStripMenuItem1.Checked = False
             fr.Close()
             InitValue(1) = 1
-            NorleNix.Common.Language = _Language.US
+            NorleNix.Common.Language = _Language.英文
             Button_toolBox.Image = My.Resources.E_tools
             If LFlag = False Then
 

@@ -383,10 +383,10 @@ Partial Public Class Frm_GenStatus_ALC404
     ''' TraditionalChinese shows the English text.
     ''' </summary>
     Private Sub SetTip(ByRef pic As PictureBox, ByVal str_C As String, ByVal str_TW As String, ByVal str_E As String)
-        If Language = _Language.Chinese Then
+        If Language = _Language.简体中文 Then
             ToolTip1.SetToolTip(pic, str_C)
 
-        ElseIf Language = _Language.TraditionalChinese Then
+        ElseIf Language = _Language.繁体中文 Then
             ToolTip1.SetToolTip(pic, str_TW)
         Else
             ToolTip1.SetToolTip(pic, str_E)

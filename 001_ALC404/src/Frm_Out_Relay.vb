@@ -133,7 +133,7 @@ Public Class Frm_Out_Relay
                 End If
             Next
         Catch ex As Exception
-            MsgBox(Me.Text & "   " & Common.Info(ALC404.ParaSet.info_Text.读取配置数据错误))
+            MsgBox(Me.Text & "   " & Common.Info(Global.ALC404.ParaSet.info_Text.读取配置数据错误))
         End Try
 
     End Sub

@@ -19,14 +19,14 @@ Module Initial_Value
         Dim warnstr As String
 
         'String flag value setting
-        If (NorleNix.Common.Language = NorleNix.Common._Language.CN) Then
+        If (NorleNix.Common.Language = NorleNix.Common._Language.简体中文) Then
             openstr = "开路"
             highstr = "高"
             lowstr = "低"
             shutdownstr = "停机"
             tripstopstr = "跳闸停机"
             warnstr = "警告"
-        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.TW) Then
+        ElseIf (NorleNix.Common.Language = NorleNix.Common._Language.繁体中文) Then
             openstr = "開路"
             highstr = "高"
             lowstr = "低"
