@@ -158,6 +158,94 @@ Partial Public Class FrmMain
         End If
 
     End Sub
+    ''' <summary>
+    ''' 新建: the factory defaults and default labels replace the edited configuration.
+    ''' </summary>
+    Private Sub NewFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALC404ToolStripMenuItem1.Click, ALC404ToolStripMenuItem2.Click
+        If MsgBox(Common.Info(ParaSet.info_Text.新建), MsgBoxStyle.OkCancel + MsgBoxStyle.Question, Common.Info(ParaSet.info_Text.提示)) <> MsgBoxResult.Ok Then
+            Exit Sub
+        End If
+        Define.InitValue(0) = "ALC404"
+        ALC404ToolStripMenuItem.Checked = True
+        Call Initial_Value.InitConfig_Init()
+        Define.InitConfig.CopyTo(Define.IndataConfig, 0)
+        config_to_string(2)
+        Define.ReadWriteFlag = 1
+        fr.Enabled = False
+        fr.Enabled = True
+        ToolStripTextBox_configFileAddress.Text = ""
+        ToolStripTextBox_configFileAddress.Visible = False
+        ToolStripLabel_name_configFile.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' 保存: to the open file, else as Save As.
+    ''' </summary>
+    Private Sub SaveFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, ToolStripButton_saveFile.Click
+        If System.IO.File.Exists(ToolStripTextBox_configFileAddress.Text) Then
+            WriteFile(ToolStripTextBox_configFileAddress.Text)
+        Else
+            SaveFileAs(sender, e)
+        End If
+    End Sub
+
+    Private Sub SaveFileAs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 另存为ToolStripMenuItem.Click
+        Dim cf As New SaveFileDialog
+        cf.Filter = "config.hgm|*.hgm"
+        If (cf.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+            WriteFile(cf.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes the layout OpenFile reads: a version line, the model line, then the data lines in
+    ''' OpenFile's order (0-439 words, the ten Chinese and ten English labels, 640-659, the Chinese
+    ''' SPN labels 2-11, 760-779, the English SPN labels 2-11). Keys are ignored on reading.
+    ''' </summary>
+    Public Sub WriteFile(ByVal configPC As String)
+        Dim fp As Integer
+        Dim i As Integer
+        ' The open page stores its controls first.
+        Define.ReadWriteFlag = 2
+        fr.Enabled = False
+        fr.Enabled = True
+        Try
+            fp = FreeFile()
+            FileOpen(fp, configPC, OpenMode.Output)
+            Print(fp, "Version= Ver1.0.0.4" & vbNewLine)
+            Print(fp, "Module= " & Define.InitValue(0) & vbNewLine)
+            For i = 0 To 439
+                Print(fp, i & "= " & Define.IndataConfig(i) & vbNewLine)
+            Next
+            For i = 0 To 9
+                Print(fp, "CN" & i & "= " & Define.Config_string_define_CN(i) & vbNewLine)
+            Next
+            For i = 0 To 9
+                Print(fp, "US" & i & "= " & Define.Config_string_define_US(i) & vbNewLine)
+            Next
+            For i = 640 To 659
+                Print(fp, i & "= " & Define.IndataConfig(i) & vbNewLine)
+            Next
+            For i = 2 To 11
+                Print(fp, "SPN_CN" & i & "= " & Define.Config_string_SPN_CN(i) & vbNewLine)
+            Next
+            For i = 760 To 779
+                Print(fp, i & "= " & Define.IndataConfig(i) & vbNewLine)
+            Next
+            For i = 2 To 11
+                Print(fp, "SPN_US" & i & "= " & Define.Config_string_SPN_US(i) & vbNewLine)
+            Next
+            FileClose(fp)
+            ToolStripTextBox_configFileAddress.Text = configPC
+            ToolStripTextBox_configFileAddress.Visible = True
+            ToolStripLabel_name_configFile.Text = IIf(Define.InitValue(1) = 1, "Config File:", "配置文件：")
+            ToolStripLabel_name_configFile.Visible = True
+            MsgBox(Common.Info(ParaSet.info_Text.文件保存成功), MsgBoxStyle.Information, Common.Info(ParaSet.info_Text.提示))
+        Catch ex As Exception
+            FileClose(fp)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示))
+        End Try
+    End Sub
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Me.Close()
     End Sub

@@ -117,9 +117,10 @@ Partial Public Class FrmMain
         Next
         ToolStripTextBox_moduleAddress.EndUpdate()
 
-        Call ComCheck()
-
+        ' Works reads Init.ini first, so ComCheck shows and opens the saved port.
         Call Works()
+
+        Call ComCheck()
 
         Select Case InitValue(0)
             Case "ALC404"
@@ -488,6 +489,27 @@ Partial Public Class FrmMain
         Help.ShowHelp(Me, strPath)
     End Sub
 
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(Application.ProductName & "  V" & Application.ProductVersion, MsgBoxStyle.Information, Info(info_Text.关于))
+    End Sub
+
+    ''' <summary>
+    ''' 在线更新: opens the update address (My.Settings.UpdateUrl) with the system's default
+    ''' handler once it answers.
+    ''' </summary>
+    Private Sub 在线更新ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 在线更新ToolStripMenuItem.Click
+        Try
+            Dim request As Net.WebRequest = Net.WebRequest.Create(My.Settings.UpdateUrl)
+            request.Timeout = 5000
+            request.GetResponse().Close()
+            Process.Start(My.Settings.UpdateUrl)
+        Catch ex As Net.WebException When ex.Status = Net.WebExceptionStatus.Timeout
+            MsgBox(Info(info_Text.网络连接超时), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+        Catch ex As Exception
+            MsgBox(Info(info_Text.网络检测失败), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+        End Try
+    End Sub
+
 #End Region
 
     ''' <summary>
@@ -523,6 +545,48 @@ Partial Public Class FrmMain
         WorkNum = 5
 
 
+    End Sub
+
+    ''' <summary>
+    ''' 选项-模块-ALC404
+    ''' </summary>
+    Private Sub ALC404ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ALC404ToolStripMenuItem.Click
+        InitValue(0) = "ALC404"
+        ALC404ToolStripMenuItem.Checked = True
+        Call TreeLanguage()
+    End Sub
+
+    ''' <summary>
+    ''' 操作权限: 1 = technician 1, 2 = technician 2, 3 = engineer; Init.ini keeps them.
+    ''' </summary>
+    Private Sub 操作权限ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 操作权限ToolStripMenuItem.Click
+        Dim user As String
+        Dim newPW As String
+        user = InputBox(IIf(InitValue(1) = 0, "1 技术员1    2 技术员2    3 工程师", "1 Technician1    2 Technician2    3 Engineer"), 操作权限ToolStripMenuItem.Text)
+        If user <> "1" And user <> "2" And user <> "3" Then
+            Exit Sub
+        End If
+        Dim i As Integer = IIf(user = "3", 1, 0)
+        Dim j As Integer = IIf(user = "2", 1, 0)
+        If InputBox(IIf(InitValue(1) = 0, "当前密码", "Current password"), 操作权限ToolStripMenuItem.Text) <> OperatePW(i, j) Then
+            MsgBox(Info(info_Text.密码错误或无权操作), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+            Exit Sub
+        End If
+        newPW = InputBox(IIf(InitValue(1) = 0, "新密码", "New password"), 操作权限ToolStripMenuItem.Text)
+        If InputBox(IIf(InitValue(1) = 0, "再次输入新密码", "New password again"), 操作权限ToolStripMenuItem.Text) <> newPW Then
+            MsgBox(Info(info_Text.密码输入不一致), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+            Exit Sub
+        End If
+        OperatePW(i, j) = newPW
+    End Sub
+
+    ''' <summary>
+    ''' 取消 stops a configuration write at its next word.
+    ''' </summary>
+    Private Sub Button_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_cancel.Click
+        If MsgBox(Info(info_Text.确定要取消), MsgBoxStyle.OkCancel + MsgBoxStyle.Question, Info(info_Text.提示)) = MsgBoxResult.Ok Then
+            CancelFlag = 0
+        End If
     End Sub
 
     ''' <summary>
@@ -676,5 +740,69 @@ Partial Public Class FrmMain
             MsgBox(ex.Message)
         End Try
     End Sub
+#End Region
+
+#Region "导航树"
+    ''' <summary>
+    ''' Rebuilds TreeView1 in the language of InitValue(1): node 0 holds the configuration pages,
+    ''' node 1 the monitoring pages, and the calibration branch (node 2, added by Ctrl+J Ctrl+Z) is
+    ''' kept when it is there. The tags are those TreeViewEvents dispatches.
+    ''' </summary>
+    Friend Sub TreeLanguage()
+        Dim cn As Boolean = (InitValue(1) = 0)
+        Dim adjust As TreeNode = Nothing
+        Dim node As TreeNode
+        Dim i As Integer
+
+        Sensor_Tree_display()
+        If TreeView1.Nodes.Count > 2 Then
+            adjust = TreeView1.Nodes(2)
+        End If
+        TreeView1.BeginUpdate()
+        TreeView1.Nodes.Clear()
+
+        node = TreeView1.Nodes.Add(IIf(cn, "模块配置", "Edit Config"))
+        AddTreeNode(node.Nodes, "定时器设置", "Timers", &H100000)
+        AddTreeNode(node.Nodes, "发动机设置", "Engine", &H101000)
+        AddTreeNode(node.Nodes, "电池设置", "Battery", &H101100)
+        AddTreeNode(node.Nodes, "转速设置", "Speed", &H101200)
+        AddTreeNode(node.Nodes, "发电机选项", "Generator Options", &H102000)
+        AddTreeNode(node.Nodes, "发电机电压", "Generator Voltage", &H102100)
+        AddTreeNode(node.Nodes, "发电机频率", "Generator Frequency", &H102200)
+        AddTreeNode(node.Nodes, "市电选项", "Mains Options", &H102500)
+        AddTreeNode(node.Nodes, "市电电压", "Mains Voltage", &H102600)
+        AddTreeNode(node.Nodes, "市电频率", "Mains Frequency", &H102700)
+        AddTreeNode(node.Nodes, "负载设置", "Loads", &H103000)
+        For i = 0 To 2
+            AddTreeNode(node.Nodes, Sensor_String_C(i), Sensor_String_E(i), &H104000 + &H100 * i)
+        Next
+        AddTreeNode(node.Nodes, "ECU水温", "ECU Water Temp.", &H104300)
+        AddTreeNode(node.Nodes, "ECU油压", "ECU Oil Pressure", &H104400)
+        AddTreeNode(node.Nodes, "输入口设置", "Inputs", &H105000)
+        AddTreeNode(node.Nodes, "输出口设置", "Outputs", &H106000)
+        AddTreeNode(node.Nodes, "定时开机", "Scheduled Start", &H107000)
+        AddTreeNode(node.Nodes, "日出日落", "Sunrise/Sunset", &H108000)
+        AddTreeNode(node.Nodes, "模块设置", "Module", &H109000)
+        AddTreeNode(node.Nodes, "SPN设置", "SPN", &H109001)
+
+        node = AddTreeNode(TreeView1.Nodes, "模块监控", "Module Monitoring", &H110000)
+        AddTreeNode(node.Nodes, "运行状态", "Status", &H110000)
+        AddTreeNode(node.Nodes, "电参量", "Electrical Values", &H111000)
+        AddTreeNode(node.Nodes, "事件记录", "Event Log", &H112000)
+
+        If adjust IsNot Nothing Then
+            adjust.Text = IIf(cn, "模块校准", "Module Adjust")
+            For Each node In adjust.Nodes
+                node.Text = IIf(cn, "数据校准", "Data Adjust")
+            Next
+            TreeView1.Nodes.Add(adjust)
+        End If
+        TreeView1.EndUpdate()
+    End Sub
+
+    Private Function AddTreeNode(ByVal nodes As TreeNodeCollection, ByVal textC As String, ByVal textE As String, ByVal tag As Integer) As TreeNode
+        AddTreeNode = nodes.Add(IIf(InitValue(1) = 0, textC, textE))
+        AddTreeNode.Tag = tag
+    End Function
 #End Region
 End Class

@@ -11,6 +11,14 @@ Partial Public Class FrmMain
 #Region "printbutton"
 
 
+    ''' <summary>
+    ''' 打印: the parameter names come from GetName, which Fun_Name_init fills.
+    ''' </summary>
+    Private Sub 打印PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
+        Call Fun_Name_init()
+        Call printButton_Click()
+    End Sub
+
 #Region "打印按钮单击事件"
     ''' <summary>
     ''' 打印按钮单击事件

@@ -133,4 +133,11 @@ Partial Public Class FrmMain
             Panel2.Visible = True
         End If
     End Sub
+
+    ''' <summary>
+    ''' A click on the open page folds the tool panel, as a click on the strips or the title does.
+    ''' </summary>
+    Private Sub FrmMain_Click_Panle(ByVal sender As Object, ByVal e As System.EventArgs)
+        Label1_Click()
+    End Sub
 End Class

@@ -368,11 +368,12 @@ Module Initial_Value
 
         Dim index_self As Integer = 0
 
-        ' The table has 460 entries, 0 to 459. Each block starts where the previous one ends: the
-        ' engine block is 18 + 80 = 98, which is the generator start, and the last aux block ends
-        ' at 450 + 9 = 459. Changing a block length means shifting every later start in both
-        ' language branches and in InitConfig_Init.
-        ReDim GetName(459)
+        ' The table keeps the 880 entries Works gives it, as the print-out reads up to 549; 0 to
+        ' 459 are named here. Each block starts where the previous one ends: the engine block is
+        ' 18 + 80 = 98, which is the generator start, and the last aux block ends at 450 + 9 =
+        ' 459. Changing a block length means shifting every later start in both language branches
+        ' and in InitConfig_Init.
+        ReDim GetName(879)
 
         ' Any InitValue(1) other than 0 or 1 leaves the whole table Nothing.
         If InitValue(1) = 0 Then
