@@ -12,8 +12,8 @@ Public Class PtyPair
     Private ReadOnly socat As Process
 
     Public Sub New(ByVal name As String)
-        Port = "/tmp/" & name & "-prog"
-        Dim far As String = "/tmp/" & name & "-dev"
+        Port = "/tmp/" & name & Process.GetCurrentProcess().Id & "-prog"
+        Dim far As String = "/tmp/" & name & Process.GetCurrentProcess().Id & "-dev"
         socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & far) With {.UseShellExecute = False})
         Dim until As Date = Now.AddSeconds(5)
         Do Until (IO.File.Exists(Port) And IO.File.Exists(far)) Or Now > until

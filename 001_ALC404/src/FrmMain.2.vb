@@ -11,10 +11,20 @@ Partial Public Class FrmMain
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub OpenFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, ToolStripButton_openFile.Click
+        Dim cf As New OpenFileDialog   '定义  CommonFileDialog 对象变量 cf 
+        With cf
+            .Filter = "config.hgm|*.hgm"   '过滤器 该过滤器用于筛选出硬盘中符合要求的文件 双引号为分隔符 放入下拉列表中
+        End With
+
+        '选择器显示
+        If (cf.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+            OpenFile(cf.FileName) ' 获取文件路径
+        End If
+    End Sub
+
+    Public Sub OpenFile(ByVal configPC As String)
         ' Reads the file twice: a first pass finds the header (optional version line and model
         ' name), a second fills the tables.
-        Dim cf As New OpenFileDialog   '定义  CommonFileDialog 对象变量 cf 
-        Dim configPC As String
         Dim addstr As String = ""
         Dim i As UInt16 = 0
         Dim Closeone As UInt16 = 0    '关闭标志 只关闭一次
@@ -26,17 +36,9 @@ Partial Public Class FrmMain
         Dim ParaSum As UInt16 = 0
         Dim Bits As UInt16 = 0
         '************************
-        With cf
-            .Filter = "config.hgm|*.hgm"   '过滤器 该过滤器用于筛选出硬盘中符合要求的文件 双引号为分隔符 放入下拉列表中
-        End With
-
-
-        '选择器显示
-        If (cf.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
 
             Define.Display_Output_Costom = True
 
-            configPC = cf.FileName ' 获取文件路径
             ToolStripTextBox_configFileAddress.Text = configPC
 
             ToolStripTextBox_configFileAddress.Visible = True
@@ -154,8 +156,6 @@ Partial Public Class FrmMain
                 MsgBox(Common.Info(ParaSet.info_Text.打开文件时出错), MsgBoxStyle.Exclamation, Common.Info(ParaSet.info_Text.提示)) '出现异常则显示信息对话框
                 FileClose(Temp_Int)
             End Try
-
-        End If
 
     End Sub
     ''' <summary>

@@ -1,0 +1,110 @@
+''' <summary>
+''' The main window's jobs: the navigation tree, New, Save and Open, and cancelling a write.
+''' </summary>
+<Collection("Globals")>
+Public Class FrmMainTests
+
+    Private ReadOnly frm As FrmMain
+
+    Public Sub New()
+        Define.IndataConfig = New UInt16(879) {}
+        Define.ModConfig = New UInt16(879) {}
+        Define.RealTimeData = New UInt16(143) {}
+        Define.InitValue(0) = "ALC404"
+        Define.InitValue(1) = 1
+        Define.ComCmd = Nothing
+        Define.ComCmd.RModeConfig = True
+        Initial_Value.InitConfig_Init()
+        Define.InitConfig.CopyTo(Define.IndataConfig, 0)
+        ALC404_MainF.config_to_string()
+        frm = ALC404.My.MyProject.Forms.FrmMain
+    End Sub
+
+    Private Shared Function Tags(ByVal nodes As TreeNodeCollection) As IEnumerable(Of Integer)
+        Return nodes.Cast(Of TreeNode)().SelectMany(Function(n) If(n.Tag Is Nothing, {}, {CInt(n.Tag)}).Concat(Tags(n.Nodes)))
+    End Function
+
+    <Fact>
+    Public Sub TreeHoldsEveryPageInTheCurrentLanguage()
+        frm.TreeLanguage()
+        Assert.Equal({&H100000, &H101000, &H101100, &H101200, &H102000, &H102100, &H102200, &H102500, &H102600, &H102700,
+                      &H103000, &H104000, &H104100, &H104200, &H104300, &H104400, &H105000, &H106000, &H107000, &H108000,
+                      &H109000, &H109001, &H110000, &H111000, &H112000}, Tags(frm.TreeView1.Nodes).Distinct().OrderBy(Function(t) t))
+        Assert.Equal("Edit Config", frm.TreeView1.Nodes(0).Text)
+        Assert.Equal(&H110000, frm.TreeView1.Nodes(1).Tag)
+        Assert.Equal("Engine Temp.", frm.TreeView1.Nodes(0).Nodes(11).Text)
+
+        ' The calibration branch survives a rebuild, in the new language.
+        frm.TreeView1.Nodes.Add("Module Adjust").Nodes.Add("Data Adjust").Tag = &H121000
+        Define.InitValue(1) = 0
+        frm.TreeLanguage()
+        Assert.Equal({"模块配置", "模块监控", "模块校准"}, frm.TreeView1.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+        Assert.Equal(&H121000, frm.TreeView1.Nodes(2).Nodes(0).Tag)
+    End Sub
+
+    <Fact>
+    Public Sub SaveThenOpenGivesBackTheConfiguration()
+        Dim file As String = IO.Path.GetTempFileName()
+        Define.IndataConfig(5) = 42
+        Define.IndataConfig(439) = 7
+        Define.IndataConfig(645) = 3
+        Define.IndataConfig(770) = 9
+        Define.Config_string_define_US(1) = "Door"
+        Define.Config_string_SPN_US(2) = "Fan"
+        Dim saved = Define.IndataConfig.Clone()
+        Using answer As New MsgBoxAnswer
+            frm.WriteFile(file)
+            Assert.Equal({ParaSet.info_Text_E(ParaSet.info_Text.文件保存成功)}, answer.Texts)
+        End Using
+
+        Define.IndataConfig = New UInt16(879) {}
+        Define.Config_string_define_US(1) = ""
+        Define.Config_string_SPN_US(2) = ""
+        frm.OpenFile(file)
+        For Each i In Enumerable.Range(0, 440).Concat(Enumerable.Range(640, 20)).Concat(Enumerable.Range(760, 20))
+            Assert.Equal(saved(i), Define.IndataConfig(i))
+        Next
+        Assert.Equal("Door", Define.Config_string_define_US(1))
+        Assert.Equal("Door", Define.Config_string_define(1))
+        Assert.Equal("Fan", Define.Config_string_SPN_US(2))
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub NewRestoresTheDefaultsOnlyWhenConfirmed()
+        Define.IndataConfig(5) = 42
+        Using New MsgBoxAnswer(DialogResult.Cancel)
+            frm.ALC404ToolStripMenuItem2.PerformClick()
+        End Using
+        Assert.Equal(42US, Define.IndataConfig(5))
+        Using New MsgBoxAnswer(DialogResult.OK)
+            frm.ALC404ToolStripMenuItem2.PerformClick()
+        End Using
+        Assert.Equal(Define.InitConfig, Define.IndataConfig)
+    End Sub
+
+    <Fact>
+    Public Sub CancelStopsAWrite()
+        Using pty As New PtyPair("alc-cancel"), answer As New MsgBoxAnswer(DialogResult.OK)
+            pty.Connect()
+            Dim log As New List(Of Byte())
+            pty.Serve(log)
+            For i = 0 To 100
+                Define.IndataConfig(i) = Define.ModConfig(i) + 1US
+            Next
+            Define.CancelFlag = 1
+            ' The click lands while WriteConfig waits for the first replies.
+            Dim click As New Timer With {.Interval = 1}
+            AddHandler click.Tick, Sub()
+                                       click.Stop()
+                                       GetType(FrmMain).GetMethod("Button_cancel_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {Nothing, EventArgs.Empty})
+                                   End Sub
+            click.Start()
+            Assert.False(ALC404_MainF.WriteConfig())
+            Assert.InRange(log.Count, 1, 100)
+            Assert.Equal(0, Define.CancelFlag)
+            Define.CancelFlag = 1
+        End Using
+    End Sub
+
+End Class
