@@ -48,6 +48,7 @@ Partial Class Frm_Out_Relay
         Me.ComboBox_activeType_output2 = New System.Windows.Forms.ComboBox
         Me.Label_index_output2 = New System.Windows.Forms.Label
         Me.ComboBox_setType_output2 = New System.Windows.Forms.ComboBox
+        Me.Button_outDelay = New System.Windows.Forms.Button
         Me.Panel1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -58,6 +59,7 @@ Partial Class Frm_Out_Relay
         '
         resources.ApplyResources(Me.Panel1, "Panel1")
         Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Controls.Add(Me.Button_outDelay)
         Me.Panel1.Name = "Panel1"
         '
         'GroupBox1
@@ -244,6 +246,15 @@ Partial Class Frm_Out_Relay
         Me.ComboBox_setType_output2.ForeColor = System.Drawing.Color.Black
         Me.ComboBox_setType_output2.Name = "ComboBox_setType_output2"
         '
+        'Button_outDelay
+        '
+        Me.Button_outDelay.Location = New System.Drawing.Point(12, 12)
+        Me.Button_outDelay.Name = "Button_outDelay"
+        Me.Button_outDelay.Size = New System.Drawing.Size(160, 30)
+        Me.Button_outDelay.TabIndex = 1
+        Me.Button_outDelay.Text = "输出延时设置"
+        Me.Button_outDelay.UseVisualStyleBackColor = True
+        '
         'Frm_Out_Relay
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
@@ -284,4 +295,5 @@ Partial Class Frm_Out_Relay
     Friend WithEvents Label_index_output5 As System.Windows.Forms.Label
     Friend WithEvents ComboBox_activeType_output5 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox_setType_output5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button_outDelay As System.Windows.Forms.Button
 End Class

@@ -67,6 +67,8 @@ Public Class Frm_Out_Relay
             Next
         End If
         Linguister()
+        ' The button goes under GroupBox1, wherever the resources put it.
+        Button_outDelay.Location = New Point(GroupBox1.Left, GroupBox1.Bottom + 8)
 
         ' Items must be added before this call, because setting SelectedIndex beyond the list
         ' throws.
@@ -82,14 +84,17 @@ Public Class Frm_Out_Relay
             GroupBox1.Text = "开关量输出口设置内容"
             GroupBox2.Text = "模块继电器输出(共公共端输出)"
             GroupBox4.Text = "模块继电器输出(无源输出)"
+            Button_outDelay.Text = "输出延时设置"
         ElseIf Define.InitValue.Item(1) = 2 Then
             GroupBox1.Text = "开关量输出口设置内容"
             GroupBox2.Text = "模块继电器输出(共公共端输出)"
             GroupBox4.Text = "模块继电器输出(无源输出)"
+            Button_outDelay.Text = "输出延时设置"
         Else    '默认英文
             GroupBox1.Text = "Output Options"
             GroupBox2.Text = "Module Relay Outputs(Same Port Out)"
             GroupBox4.Text = "Module Relay Output(Volt Free)"
+            Button_outDelay.Text = "Output Delay"
         End If
     End Sub
 
@@ -175,6 +180,11 @@ Public Class Frm_Out_Relay
             MsgBox(ex.ToString)
         End Try
 
+    End Sub
+
+    Private Sub Button_outDelay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_outDelay.Click
+        ' The dialog reads IndataConfig on Load and writes it back when closed.
+        Frm_Out_Delay_User.ShowDialog()
     End Sub
 
     '------------------------------------------------------------
