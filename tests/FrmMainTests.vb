@@ -26,6 +26,8 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub TreeHoldsEveryPageInTheCurrentLanguage()
+        ' FrmMain_Load clears the designer's nodes before the first rebuild.
+        frm.TreeView1.Nodes.Clear()
         frm.TreeLanguage()
         Assert.Equal({&H100000, &H101000, &H101100, &H101200, &H102000, &H102100, &H102200, &H102500, &H102600, &H102700,
                       &H103000, &H104000, &H104100, &H104200, &H104300, &H104400, &H105000, &H106000, &H107000, &H108000,
@@ -88,7 +90,7 @@ Public Class FrmMainTests
         Using pty As New PtyPair("alc-cancel"), answer As New MsgBoxAnswer(DialogResult.OK)
             pty.Connect()
             Dim log As New List(Of Byte())
-            pty.Serve(log)
+            pty.Serve(log, 10)
             For i = 0 To 100
                 Define.IndataConfig(i) = Define.ModConfig(i) + 1US
             Next

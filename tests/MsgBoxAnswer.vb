@@ -18,7 +18,7 @@ Public Class MsgBoxAnswer
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
             Dim field = Function(name As String) box.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
             Texts.Add(CStr(field("msgbox_text")))
-            Dim button = CType(field("buttons"), Button()).FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Answer)
+            Dim button = CType(field("buttons"), Button()).FirstOrDefault(Function(b) b IsNot Nothing AndAlso (b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString()))
             If button IsNot Nothing Then button.PerformClick() Else box.Close()
         Next
     End Sub

@@ -59,9 +59,9 @@ Public Class PtyPair
 
     ''' <summary>
     ''' Answers each function 3 request in the background with register values equal to their
-    ''' address, and each function 6 request with its echo; every request is logged.
+    ''' address, and each function 6 request with its echo, after delayMs; every request is logged.
     ''' </summary>
-    Public Function Serve(ByVal log As List(Of Byte())) As Threading.Thread
+    Public Function Serve(ByVal log As List(Of Byte()), Optional ByVal delayMs As Integer = 0) As Threading.Thread
         Dim t As New Threading.Thread(
             Sub()
                 Try
@@ -71,6 +71,7 @@ Public Class PtyPair
                             log.Add(req)
                         End SyncLock
                         Dim start As Integer = req(2) * 256 + req(3), count As Integer = req(4) * 256 + req(5)
+                        Threading.Thread.Sleep(delayMs)
                         If req(1) = 3 Then
                             Dim r As New List(Of Byte) From {req(0), 3, CByte(count * 2)}
                             For k = 0 To count - 1

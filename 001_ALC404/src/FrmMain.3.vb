@@ -761,7 +761,7 @@ Partial Public Class FrmMain
         TreeView1.BeginUpdate()
         TreeView1.Nodes.Clear()
 
-        node = TreeView1.Nodes.Add(IIf(cn, "模块配置", "Edit Config"))
+        node = TreeView1.Nodes.Add(If(cn, "模块配置", "Edit Config"))
         AddTreeNode(node.Nodes, "定时器设置", "Timers", &H100000)
         AddTreeNode(node.Nodes, "发动机设置", "Engine", &H101000)
         AddTreeNode(node.Nodes, "电池设置", "Battery", &H101100)
@@ -791,9 +791,9 @@ Partial Public Class FrmMain
         AddTreeNode(node.Nodes, "事件记录", "Event Log", &H112000)
 
         If adjust IsNot Nothing Then
-            adjust.Text = IIf(cn, "模块校准", "Module Adjust")
+            adjust.Text = If(cn, "模块校准", "Module Adjust")
             For Each node In adjust.Nodes
-                node.Text = IIf(cn, "数据校准", "Data Adjust")
+                node.Text = If(cn, "数据校准", "Data Adjust")
             Next
             TreeView1.Nodes.Add(adjust)
         End If
@@ -801,7 +801,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Function AddTreeNode(ByVal nodes As TreeNodeCollection, ByVal textC As String, ByVal textE As String, ByVal tag As Integer) As TreeNode
-        AddTreeNode = nodes.Add(IIf(InitValue(1) = 0, textC, textE))
+        AddTreeNode = nodes.Add(If(InitValue(1) = 0, textC, textE))
         AddTreeNode.Tag = tag
     End Function
 #End Region
