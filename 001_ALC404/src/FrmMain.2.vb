@@ -407,7 +407,9 @@ Partial Public Class FrmMain
         '设定各个子窗体的属性：
         fr.Text = TextStr
         fr.AutoScroll = True
-        fr.AutoSize = True
+        ' A maximized MDI child that sizes itself to its content draws black under Mono; AutoScroll
+        ' alone shows what does not fit.
+        fr.AutoSize = False
         fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
         ' MdiParent must be set before Show so the page opens inside the main window rather than
         ' as a separate window.

@@ -638,7 +638,7 @@ Partial Public Class FrmMain
                     Label_windowTitle.Text = "数据校准"
                     Me.Text = InitValue(0)
                     fr.AutoScroll = True
-                    fr.AutoSize = True
+                    fr.AutoSize = False
                     fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                     fr.MdiParent = Me
                     fr.ControlBox = False
@@ -709,7 +709,7 @@ Partial Public Class FrmMain
                     Label_windowTitle.Text = "Data Adjust"
                     Me.Text = InitValue(0)
                     fr.AutoScroll = True
-                    fr.AutoSize = True
+                    fr.AutoSize = False
                     fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
                     fr.MdiParent = Me
                     fr.ControlBox = False

@@ -688,9 +688,7 @@ Partial Class Frm_Engine
         '
         resources.ApplyResources(Me.NumericUpDown_disCrankOilPress, "NumericUpDown_disCrankOilPress")
         Me.NumericUpDown_disCrankOilPress.Maximum = New Decimal(New Integer() {600, 0, 0, 0})
-        Me.NumericUpDown_disCrankOilPress.Minimum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.NumericUpDown_disCrankOilPress.Name = "NumericUpDown_disCrankOilPress"
-        Me.NumericUpDown_disCrankOilPress.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'TrackBar_disCrankOilPress
         '
@@ -701,6 +699,8 @@ Partial Class Frm_Engine
         Me.TrackBar_disCrankOilPress.Name = "TrackBar_disCrankOilPress"
         Me.TrackBar_disCrankOilPress.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBar_disCrankOilPress.Value = 200
+        Me.NumericUpDown_disCrankOilPress.Minimum = New Decimal(New Integer() {200, 0, 0, 0})
+        Me.NumericUpDown_disCrankOilPress.Value = New Decimal(New Integer() {200, 0, 0, 0})
         '
         'Label_unit_disCrankOilPress
         '

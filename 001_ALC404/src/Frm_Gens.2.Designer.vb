@@ -543,9 +543,7 @@ Partial Class Frm_Gens
         resources.ApplyResources(Me.NumericUpDown_ratedFreq, "NumericUpDown_ratedFreq")
         Me.NumericUpDown_ratedFreq.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.NumericUpDown_ratedFreq.Maximum = New Decimal(New Integer() {6000, 0, 0, 65536})
-        Me.NumericUpDown_ratedFreq.Minimum = New Decimal(New Integer() {100, 0, 0, 65536})
         Me.NumericUpDown_ratedFreq.Name = "NumericUpDown_ratedFreq"
-        Me.NumericUpDown_ratedFreq.Value = New Decimal(New Integer() {100, 0, 0, 65536})
         '
         'Label_range_ratedFreq
         '
@@ -580,6 +578,8 @@ Partial Class Frm_Gens
         Me.TrackBar_ratedFreq.Name = "TrackBar_ratedFreq"
         Me.TrackBar_ratedFreq.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBar_ratedFreq.Value = 100
+        Me.NumericUpDown_ratedFreq.Minimum = New Decimal(New Integer() {100, 0, 0, 65536})
+        Me.NumericUpDown_ratedFreq.Value = New Decimal(New Integer() {100, 0, 0, 65536})
         '
         'TrackBar_ratedVolt
         '
@@ -699,17 +699,13 @@ Partial Class Frm_Gens
         '
         resources.ApplyResources(Me.NumericUpDown_PT_secondary, "NumericUpDown_PT_secondary")
         Me.NumericUpDown_PT_secondary.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.NumericUpDown_PT_secondary.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.NumericUpDown_PT_secondary.Name = "NumericUpDown_PT_secondary"
-        Me.NumericUpDown_PT_secondary.Value = New Decimal(New Integer() {111, 0, 0, 0})
         '
         'NumericUpDown_PT_primary
         '
         resources.ApplyResources(Me.NumericUpDown_PT_primary, "NumericUpDown_PT_primary")
         Me.NumericUpDown_PT_primary.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.NumericUpDown_PT_primary.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
         Me.NumericUpDown_PT_primary.Name = "NumericUpDown_PT_primary"
-        Me.NumericUpDown_PT_primary.Value = New Decimal(New Integer() {110, 0, 0, 0})
         '
         'TrackBar_PT_secondary
         '
@@ -720,6 +716,8 @@ Partial Class Frm_Gens
         Me.TrackBar_PT_secondary.Name = "TrackBar_PT_secondary"
         Me.TrackBar_PT_secondary.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBar_PT_secondary.Value = 30
+        Me.NumericUpDown_PT_secondary.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.NumericUpDown_PT_secondary.Value = New Decimal(New Integer() {111, 0, 0, 0})
         '
         'TrackBar_PT_primary
         '
@@ -730,6 +728,8 @@ Partial Class Frm_Gens
         Me.TrackBar_PT_primary.Name = "TrackBar_PT_primary"
         Me.TrackBar_PT_primary.TickStyle = System.Windows.Forms.TickStyle.None
         Me.TrackBar_PT_primary.Value = 30
+        Me.NumericUpDown_PT_primary.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.NumericUpDown_PT_primary.Value = New Decimal(New Integer() {110, 0, 0, 0})
         '
         'Label_name_PT_secondary
         '

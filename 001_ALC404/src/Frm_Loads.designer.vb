@@ -287,7 +287,6 @@ Partial Class Frm_Loads
         resources.ApplyResources(Me.NumericUpDown_lowFuelLevel_setVal, "NumericUpDown_lowFuelLevel_setVal")
         Me.NumericUpDown_lowFuelLevel_setVal.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.NumericUpDown_lowFuelLevel_setVal.Name = "NumericUpDown_lowFuelLevel_setVal"
-        Me.NumericUpDown_lowFuelLevel_setVal.Value = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'Label_name_lowFuelLevel_lightOnNum
         '
@@ -337,6 +336,7 @@ Partial Class Frm_Loads
         Me.TrackBar_lowFuelLevel_setVal.Maximum = 1000
         Me.TrackBar_lowFuelLevel_setVal.Name = "TrackBar_lowFuelLevel_setVal"
         Me.TrackBar_lowFuelLevel_setVal.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.NumericUpDown_lowFuelLevel_setVal.Value = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'CheckBox_lowFuelLevel_lightOff
         '
@@ -379,7 +379,6 @@ Partial Class Frm_Loads
         resources.ApplyResources(Me.NumericUpDown_LightFault_setVal, "NumericUpDown_LightFault_setVal")
         Me.NumericUpDown_LightFault_setVal.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.NumericUpDown_LightFault_setVal.Name = "NumericUpDown_LightFault_setVal"
-        Me.NumericUpDown_LightFault_setVal.Value = New Decimal(New Integer() {75, 0, 0, 0})
         '
         'TrackBar_LightFault_delay
         '
@@ -427,6 +426,7 @@ Partial Class Frm_Loads
         Me.TrackBar_LightFault_setVal.Maximum = 200
         Me.TrackBar_LightFault_setVal.Name = "TrackBar_LightFault_setVal"
         Me.TrackBar_LightFault_setVal.TickStyle = System.Windows.Forms.TickStyle.None
+        Me.NumericUpDown_LightFault_setVal.Value = New Decimal(New Integer() {75, 0, 0, 0})
         '
         'ComboBox_lightFaultAct
         '
