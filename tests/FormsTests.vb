@@ -6,16 +6,7 @@
 Public Class FormsTests
 
     Public Sub New()
-        Define.RealTimeData = New UInt16(143) {}
-        Define.ModConfig = New UInt16(879) {}
-        Define.IndataConfig = New UInt16(879) {}
-        Define.InitValue(0) = "ALC404"
-        Define.InitValue(1) = 0
-        Initial_Value.InitConfig_Init()
-        Define.InitConfig.CopyTo(Define.IndataConfig, 0)
-        Define.InitConfig.CopyTo(Define.ModConfig, 0)
-        ALC404_MainF.config_to_string()
-        Initial_Value.AlarmName()
+        TestGlobals.Reset(0)
         Define.ComData_Err = True
     End Sub
 

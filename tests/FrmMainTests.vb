@@ -7,16 +7,7 @@ Public Class FrmMainTests
     Private ReadOnly frm As FrmMain
 
     Public Sub New()
-        Define.IndataConfig = New UInt16(879) {}
-        Define.ModConfig = New UInt16(879) {}
-        Define.RealTimeData = New UInt16(143) {}
-        Define.InitValue(0) = "ALC404"
-        Define.InitValue(1) = 1
-        Define.ComCmd = Nothing
-        Define.ComCmd.RModeConfig = True
-        Initial_Value.InitConfig_Init()
-        Define.InitConfig.CopyTo(Define.IndataConfig, 0)
-        ALC404_MainF.config_to_string()
+        TestGlobals.Reset()
         frm = ALC404.My.MyProject.Forms.FrmMain
     End Sub
 
@@ -94,7 +85,6 @@ Public Class FrmMainTests
             For i = 0 To 100
                 Define.IndataConfig(i) = Define.ModConfig(i) + 1US
             Next
-            Define.CancelFlag = 1
             ' The click lands while WriteConfig waits for the first replies.
             Dim click As New Timer With {.Interval = 1}
             AddHandler click.Tick, Sub()

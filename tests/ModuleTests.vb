@@ -10,15 +10,7 @@ Public Class ModuleTests
 
     Public Sub New()
         Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
-        Define.IndataConfig = New UInt16(879) {}
-        Define.ModConfig = New UInt16(879) {}
-        Define.InitConfig = New UInt16(879) {}
-        Define.RealTimeData = New UInt16(143) {}
-        Define.InData = New UInt16(879) {}
-        Define.ComCmd = Nothing
-        Define.ComCmd.RModeConfig = True
-        Define.USB_Com = False
-        Define.ControlType = 404
+        TestGlobals.Reset()
     End Sub
 
     Private Shared Function Registers(ByVal log As List(Of Byte())) As List(Of String)
@@ -87,8 +79,6 @@ Public Class ModuleTests
             pty.Connect()
             Dim log As New List(Of Byte())
             pty.Serve(log)
-            Define.InitValue(0) = "ALC404"
-            Define.CancelFlag = 1
             Define.IndataConfig(20) = 5
             Define.IndataConfig(300) = 7
             Define.IndataConfig(160) = 9
@@ -100,7 +90,6 @@ Public Class ModuleTests
             Assert.Equal(0US, Define.IndataConfig(160))
 
             log.Clear()
-            Define.ModConfig = New UInt16(879) {}
             Define.IndataConfig(160) = 9
             Define.IFWriteContrPassword = True
             Assert.True(ALC404_MainF.WriteConfig())

@@ -7,21 +7,26 @@ Imports System.IO.Ports
 Public Class PtyPair
     Implements IDisposable
 
-    Public ReadOnly Port As String
+    Public ReadOnly Port As String, Far As String
     Public ReadOnly Device As SerialPort
     Private ReadOnly socat As Process
 
-    Public Sub New(ByVal name As String)
+    ''' <summary>
+    ''' Without openFar the far end is left to another program, such as the device stand-in.
+    ''' </summary>
+    Public Sub New(ByVal name As String, Optional ByVal openFar As Boolean = True)
         Port = "/tmp/" & name & Process.GetCurrentProcess().Id & "-prog"
-        Dim far As String = "/tmp/" & name & Process.GetCurrentProcess().Id & "-dev"
+        Far = "/tmp/" & name & Process.GetCurrentProcess().Id & "-dev"
         socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & far) With {.UseShellExecute = False})
         Dim until As Date = Now.AddSeconds(5)
-        Do Until (IO.File.Exists(Port) And IO.File.Exists(far)) Or Now > until
+        Do Until (IO.File.Exists(Port) And IO.File.Exists(Far)) Or Now > until
             Threading.Thread.Sleep(20)
         Loop
-        Device = New SerialPort(far)
-        Device.ReadTimeout = 3000
-        Device.Open()
+        If openFar Then
+            Device = New SerialPort(Far)
+            Device.ReadTimeout = 3000
+            Device.Open()
+        End If
     End Sub
 
     ''' <summary>
@@ -93,7 +98,7 @@ Public Class PtyPair
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Define.COM.IsOpen Then Define.COM.Close()
-        Device.Close()
+        If Device IsNot Nothing Then Device.Close()
         If Not socat.HasExited Then socat.Kill()
     End Sub
 End Class

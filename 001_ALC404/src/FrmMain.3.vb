@@ -759,6 +759,8 @@ Partial Public Class FrmMain
             adjust = TreeView1.Nodes(2)
         End If
         TreeView1.BeginUpdate()
+        ' Mono selects the next node while the selected one is removed; no page opens for that.
+        RemoveHandler TreeView1.AfterSelect, AddressOf TreeView1_AfterSelect
         TreeView1.Nodes.Clear()
 
         node = TreeView1.Nodes.Add(If(cn, "模块配置", "Edit Config"))
@@ -797,6 +799,7 @@ Partial Public Class FrmMain
             Next
             TreeView1.Nodes.Add(adjust)
         End If
+        AddHandler TreeView1.AfterSelect, AddressOf TreeView1_AfterSelect
         TreeView1.EndUpdate()
     End Sub
 
