@@ -43,6 +43,12 @@ else
 fi
 
 if command -v xchm >/dev/null; then
-    export MONO_HELP_VIEWER=xchm
+    # Help.ShowHelp hands the viewer "<folder>\Help_CN.chm"; the wrapper turns the backslash.
+    cat > "$TMP/help" <<'EOF2'
+#!/bin/sh
+exec xchm "$(echo "$1" | tr '\\' /)"
+EOF2
+    chmod +x "$TMP/help"
+    export MONO_HELP_VIEWER="$TMP/help"
 fi
 ALC404_USB_PORT="$TMP/usb" MONO_IOMAP=all LD_PRELOAD="$PRELOAD" mono "$EXE"
