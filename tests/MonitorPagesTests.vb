@@ -56,8 +56,8 @@ Public Class MonitorPagesTests
         Define.ComCmd.WriteJZData = 0
     End Sub
 
-    ' Mono's SerialPort cannot open a pseudo terminal (it sets DTR/RTS, which a pty refuses), so the
-    ' frame goes over the USB link: the USB_HID stand-in carries it on the pty named by ALC404_USB_PORT.
+    ' The program's serial port on a socat pty pair; Mono's SerialPort opens a pty only with stubs/ptyshim.c
+    ' preloaded into the test host (it sets DTR/RTS, which a pty refuses).
     <Fact>
     Public Sub WriteSunriseSetDataSendsCityAndDelaysToSunAddr()
         Dim link = "/tmp/alc404-sun-" & Process.GetCurrentProcess().Id
@@ -67,18 +67,20 @@ Public Class MonitorPagesTests
             While Not (IO.File.Exists(link & "a") And IO.File.Exists(link & "b")) And Now < until
                 Threading.Thread.Sleep(50)
             End While
-            Environment.SetEnvironmentVariable("ALC404_USB_PORT", link & "a")
             Define.InitValue(1) = "1"
-            Define.InitValue(2) = "USB"
+            Define.InitValue(2) = link & "a"
             Define.Com_Err = False
+            Define.ModAddr = 1
             Define.IndataConfig = New UInt16(879) {}
             Define.IndataConfig(407) = 3
             Define.IndataConfig(413) = 20
             Define.IndataConfig(414) = 30
-            ' The program's own OpenCom (module Common is Friend).
+            ' The program's own OpenCom; USB_Com becomes False.
             Assert.True(GetType(Define).Assembly.GetType("ALC404.Common").GetMethod("OpenCom").Invoke(Nothing, Nothing))
             Dim frame(11) As Byte
-            Using dev As New IO.FileStream(link & "b", IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite, 1)
+            Using dev As New IO.Ports.SerialPort(link & "b")
+                dev.ReadTimeout = 5000
+                dev.Open()
                 Dim device = Threading.Tasks.Task.Run(Sub()
                                                           Dim n = 0
                                                           While n < 12
@@ -86,18 +88,17 @@ Public Class MonitorPagesTests
                                                           End While
                                                           ' The 8-byte reply: the first six bytes and their CRC, low byte first.
                                                           Dim reply = frame.Take(8).ToArray()
-                                                          Common.CRCH = &HFF : Common.CRCL = &HFF
+                                                          NorleNix.Common.CRCH = &HFF : NorleNix.Common.CRCL = &HFF
                                                           For k = 0 To 5
-                                                              Common.Calc_CRC(reply(k))
+                                                              NorleNix.Common.Calc_CRC(reply(k))
                                                           Next
-                                                          reply(6) = Common.CRCL : reply(7) = Common.CRCH
+                                                          reply(6) = NorleNix.Common.CRCL : reply(7) = NorleNix.Common.CRCH
                                                           dev.Write(reply, 0, 8)
-                                                          dev.Flush()
                                                       End Sub)
-                ' Closes the result MsgBox.
+                ' Closes the result message box (Mono's MessageBoxForm).
                 Dim closer As New Timer With {.Interval = 300}
                 AddHandler closer.Tick, Sub()
-                                            For Each m In Application.OpenForms.Cast(Of Form).ToList()
+                                            For Each m In Application.OpenForms.Cast(Of Form).Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
                                                 m.Close()
                                             Next
                                         End Sub
@@ -106,10 +107,12 @@ Public Class MonitorPagesTests
                 closer.Stop()
                 Assert.True(device.Wait(5000))
             End Using
-            ' Function 7, start 8192, two words: city 3, then sunset 30 (high byte) and sunrise 20 (low byte).
-            Assert.Equal(New Byte() {7, &H20, 0, 0, 2, 0, 3, 30, 20}, frame.Skip(1).Take(9).ToArray())
+            ' Address, function 7, start 8192, two words: city 3, then sunset 30 (high byte) and sunrise 20 (low byte).
+            Assert.Equal(New Byte() {1, 7, &H20, 0, 0, 2, 0, 3, 30, 20}, frame.Take(10).ToArray())
+            Assert.False(Define.USB_Com)
             Assert.False(Define.ComData_Err)
         Finally
+            Define.COM.Close()
             socat.Kill()
         End Try
     End Sub
