@@ -114,6 +114,7 @@ Public Class MonitorPagesTests
         Finally
             Define.COM.Close()
             socat.Kill()
+            IO.File.Delete(link & "a") : IO.File.Delete(link & "b")
         End Try
     End Sub
 End Class
