@@ -62,6 +62,14 @@ Public Class MonitorPagesTests
     Public Sub WriteSunriseSetDataSendsCityAndDelaysToSunAddr()
         Dim link = "/tmp/alc404-sun-" & Process.GetCurrentProcess().Id
         Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & link & "a pty,raw,echo=0,link=" & link & "b") With {.UseShellExecute = False})
+        ' Closes message boxes (Mono's MessageBoxForm): the result, or OpenCom's error without the pty shim.
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each m In Application.OpenForms.Cast(Of Form).Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
+                                        m.Close()
+                                    Next
+                                End Sub
+        closer.Start()
         Try
             Dim until = Now.AddSeconds(5)
             While Not (IO.File.Exists(link & "a") And IO.File.Exists(link & "b")) And Now < until
@@ -95,16 +103,7 @@ Public Class MonitorPagesTests
                                                           reply(6) = NorleNix.Common.CRCL : reply(7) = NorleNix.Common.CRCH
                                                           dev.Write(reply, 0, 8)
                                                       End Sub)
-                ' Closes the result message box (Mono's MessageBoxForm).
-                Dim closer As New Timer With {.Interval = 300}
-                AddHandler closer.Tick, Sub()
-                                            For Each m In Application.OpenForms.Cast(Of Form).Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
-                                                m.Close()
-                                            Next
-                                        End Sub
-                closer.Start()
                 Call New Frm_Sunriseset().writeSunriseSetData()
-                closer.Stop()
                 Assert.True(device.Wait(5000))
             End Using
             ' Address, function 7, start 8192, two words: city 3, then sunset 30 (high byte) and sunrise 20 (low byte).
@@ -112,6 +111,7 @@ Public Class MonitorPagesTests
             Assert.False(Define.USB_Com)
             Assert.False(Define.ComData_Err)
         Finally
+            closer.Stop()
             Define.COM.Close()
             socat.Kill()
             IO.File.Delete(link & "a") : IO.File.Delete(link & "b")
