@@ -76,28 +76,16 @@ Public Class ConfigPagesTests
     End Sub
 
     ' A stored address 0 is outside the slider's 1-254: ReadValue stops there and shows the read
-    ' error box (closed here by a timer) instead of failing; the later controls keep their defaults.
+    ' error box instead of failing; the later controls keep their defaults.
     <Fact>
     Public Sub ModuleWordOutOfRangeShowsTheReadError()
         Define.IndataConfig = New UInt16(879) {}
         Define.IndataConfig(158) = 1
-        Dim shown As String = Nothing
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each o As Form In Application.OpenForms
-                                   If o.Modal Then
-                                       shown = o.GetType().Name
-                                       t.Stop()
-                                       o.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Dim f = Page(Of Frm_Module)("0")
-        t.Dispose()
-        Assert.Equal("MessageBoxForm", shown)
-        Assert.Equal(-1, Ctl(Of ComboBox)(f, "ComboBox_language").SelectedIndex)
-        f.Dispose()
+        Using answer As New MsgBoxAnswer
+            Dim f = Page(Of Frm_Module)("0")
+            Assert.EndsWith(ParaSet.info_Text_C(ParaSet.info_Text.读取配置数据错误), answer.Texts.Single())
+            Assert.Equal(-1, Ctl(Of ComboBox)(f, "ComboBox_language").SelectedIndex)
+            f.Dispose()
+        End Using
     End Sub
 End Class

@@ -56,65 +56,26 @@ Public Class MonitorPagesTests
         Define.ComCmd.WriteJZData = 0
     End Sub
 
-    ' The program's serial port on a socat pty pair; Mono's SerialPort opens a pty only with stubs/ptyshim.c
-    ' preloaded into the test host (it sets DTR/RTS, which a pty refuses).
     <Fact>
     Public Sub WriteSunriseSetDataSendsCityAndDelaysToSunAddr()
-        Dim link = "/tmp/alc404-sun-" & Process.GetCurrentProcess().Id
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & link & "a pty,raw,echo=0,link=" & link & "b") With {.UseShellExecute = False})
-        ' Closes message boxes (Mono's MessageBoxForm): the result, or OpenCom's error without the pty shim.
-        Dim closer As New Timer With {.Interval = 300}
-        AddHandler closer.Tick, Sub()
-                                    For Each m In Application.OpenForms.Cast(Of Form).Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
-                                        m.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        Try
-            Dim until = Now.AddSeconds(5)
-            While Not (IO.File.Exists(link & "a") And IO.File.Exists(link & "b")) And Now < until
-                Threading.Thread.Sleep(50)
-            End While
+        Using pty As New PtyPair("alc-sun"), answer As New MsgBoxAnswer
+            pty.Connect()
             Define.InitValue(1) = "1"
-            Define.InitValue(2) = link & "a"
-            Define.Com_Err = False
             Define.ModAddr = 1
             Define.IndataConfig = New UInt16(879) {}
             Define.IndataConfig(407) = 3
             Define.IndataConfig(413) = 20
             Define.IndataConfig(414) = 30
-            ' The program's own OpenCom; USB_Com becomes False.
-            Assert.True(GetType(Define).Assembly.GetType("ALC404.Common").GetMethod("OpenCom").Invoke(Nothing, Nothing))
-            Dim frame(11) As Byte
-            Using dev As New IO.Ports.SerialPort(link & "b")
-                dev.ReadTimeout = 5000
-                dev.Open()
-                Dim device = Threading.Tasks.Task.Run(Sub()
-                                                          Dim n = 0
-                                                          While n < 12
-                                                              n += dev.Read(frame, n, 12 - n)
-                                                          End While
-                                                          ' The 8-byte reply: the first six bytes and their CRC, low byte first.
-                                                          Dim reply = frame.Take(8).ToArray()
-                                                          NorleNix.Common.CRCH = &HFF : NorleNix.Common.CRCL = &HFF
-                                                          For k = 0 To 5
-                                                              NorleNix.Common.Calc_CRC(reply(k))
-                                                          Next
-                                                          reply(6) = NorleNix.Common.CRCL : reply(7) = NorleNix.Common.CRCH
-                                                          dev.Write(reply, 0, 8)
-                                                      End Sub)
-                Call New Frm_Sunriseset().writeSunriseSetData()
-                Assert.True(device.Wait(5000))
-            End Using
+            ' The device answers function 7 with the first six bytes and their CRC.
+            Dim device = Threading.Tasks.Task.Run(Function()
+                                                      Dim frame = pty.ReadFrame(12)
+                                                      pty.Reply(frame.Take(6).ToArray())
+                                                      Return frame
+                                                  End Function)
+            Call New Frm_Sunriseset().writeSunriseSetData()
             ' Address, function 7, start 8192, two words: city 3, then sunset 30 (high byte) and sunrise 20 (low byte).
-            Assert.Equal(New Byte() {1, 7, &H20, 0, 0, 2, 0, 3, 30, 20}, frame.Take(10).ToArray())
-            Assert.False(Define.USB_Com)
-            Assert.False(Define.ComData_Err)
-        Finally
-            closer.Stop()
-            Define.COM.Close()
-            socat.Kill()
-            IO.File.Delete(link & "a") : IO.File.Delete(link & "b")
-        End Try
+            Assert.Equal(New Byte() {1, 7, &H20, 0, 0, 2, 0, 3, 30, 20}, device.Result.Take(10).ToArray())
+            Assert.Equal({ParaSet.info_Text_E(ParaSet.info_Text.日出日落信息写入完成)}, answer.Texts)
+        End Using
     End Sub
 End Class
