@@ -48,4 +48,20 @@ Public Class ConfigPages2Tests
         Assert.Equal(New UInt16() {0, 2, 10, 25, 60, 1, 1}, Define.IndataConfig.Skip(324).Take(7).ToArray())
         Assert.Equal(CUShort(30), Define.IndataConfig(308))
     End Sub
+    ' The label typed into an input's box is kept when the page closes.
+    <Fact>
+    Public Sub InputLabelIsKeptOnClose()
+        TestGlobals.Reset()
+        Define.Input_Frm_Num = 1
+        ' An MDI child, as FrmMain shows its pages.
+        Dim main As New Form With {.IsMdiContainer = True}
+        main.Show()
+        Dim f As New Frm_Input With {.MdiParent = main}
+        f.Show()
+        Ctl(Of System.Windows.Forms.ComboBox)(f, "ComboBox_string_input1").Text = "Pump"
+        f.Close()
+        main.Close()
+        Assert.Equal("Pump", Define.Config_string_define_US(0))
+        Assert.Equal("Input2", Define.Config_string_define_US(1))
+    End Sub
 End Class

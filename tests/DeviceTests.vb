@@ -61,15 +61,21 @@ Public Class DeviceTests
         Assert.Equal(Define.ModConfig, Define.IndataConfig)
     End Sub
 
-    <Fact>
-    Public Sub WrittenWordReadsBack()
-        Connect(serial.Port)
+    ' Over USB a boot picture chosen before goes out with the write, once.
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub WrittenWordReadsBack(ByVal overUsb As Boolean)
+        Connect(If(overUsb, "USB", serial.Port))
         ReadConfiguration()
+        Assert.Equal(0, Define.ReadWriteFlag)
+        NorleNix.Common.ComCmd.WritePicture = overUsb
         Define.IndataConfig(0) = 42
         Define.ComCmd.WConfig = True
         Define.WorkNum = 5
         RunUntil(Function() Not Define.ComCmd.WConfig)
         Assert.Equal(ParaSet.info_Text_E(ParaSet.info_Text.模块配置写入完成), answer.Texts.Last())
+        Assert.False(NorleNix.Common.ComCmd.WritePicture)
         Define.IndataConfig(0) = 0
         ReadConfiguration()
         Assert.Equal(42US, Define.IndataConfig(0))

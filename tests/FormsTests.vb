@@ -49,4 +49,14 @@ Public Class FormsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub EnginePageFollowsTheLanguage()
+        Define.InitValue(1) = 1
+        Using f As New Frm_Engine
+            f.Show()
+            Assert.Equal("Flywheel Teeth", f.Label_name_teeth.Text)
+            Assert.Equal(ParaSet.EngineType_E(0), f.ComboBox_engineType.Items(0))
+        End Using
+    End Sub
+
 End Class

@@ -74,6 +74,7 @@ Public Class FrmMainTests
             frm.ALC404ToolStripMenuItem2.PerformClick()
         End Using
         Assert.Equal(Define.InitConfig, Define.IndataConfig)
+        Assert.Equal(0, Define.ReadWriteFlag)
     End Sub
 
     <Fact>

@@ -98,11 +98,17 @@ Public Class ModuleTests
     End Sub
 
     <Fact>
-    Public Sub AsciiLabelRoundTrips()
+    Public Sub LabelsRoundTrip()
         ALC404.Common.Set_Str_Name(440, "Input1", 2)
         Assert.Equal({&H6E49US, &H7570US, &H3174US, &H2020US}, Define.IndataConfig.Skip(440).Take(4).ToArray())
         Assert.Equal(&H2020US, Define.IndataConfig(449))
         Assert.Equal("Input1", ALC404.Common.Get_Str_Name(440, 2))
+        ' Other characters are stored as their place in the font table, lead byte &HFA up.
+        Define.StrWord = "输入口"
+        ALC404.Common.Set_Str_Name(450, "输入口2", 2)
+        Assert.Equal(&HFAUS, Define.IndataConfig(450))
+        Assert.Equal("输入口2", ALC404.Common.Get_Str_Name(450, 2))
+        Assert.Equal("口2", ALC404.Common.Str_sd("口门2", False))
     End Sub
 
     <Fact>

@@ -416,6 +416,9 @@ Module ALC404_MainF
                     ReadWriteFlag = 1
                     FrmMain.fr.Enabled = False
                     FrmMain.fr.Enabled = True
+                    ' The request is one-shot: a page that leaves it set would reload at every
+                    ' later Enabled change, which Mono makes around each modal box.
+                    ReadWriteFlag = 0
                     FrmMain.TreeLanguage()
                     FrmMain.TreeView1.Nodes(0).Expand()
                     FrmMain.TreeView1.SelectedNode = FrmMain.TreeView1.Nodes(0)   '子节点 可修改
@@ -469,6 +472,7 @@ Module ALC404_MainF
 
                 FrmMain.fr.Enabled = False
                 FrmMain.fr.Enabled = True
+                ReadWriteFlag = 0
 
                 ' Labels must be encoded into IndataConfig before writeSPN and WriteConfig read
                 ' from it.
@@ -484,6 +488,8 @@ Module ALC404_MainF
                         MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                         Exit Sub
                     End If
+                    ' Sent once: the next write goes without it.
+                    NorleNix.Common.ComCmd.WritePicture = False
                 End If
                 FrmMain.ToolStripProgressBar1.Value = 0
                 Dim flag As Boolean = True
@@ -1024,10 +1030,11 @@ Module ALC404_MainF
         End If
         ModPassword = InData(0)
         If ModPassword <> ContrPassword Then
-            Dim inp As New InPW
-            If (inp.ShowDialog() <> Windows.Forms.DialogResult.OK) Then
-                Return ReadPWResult.密码错误
-            End If
+            Using inp As New InPW
+                If (inp.ShowDialog() <> Windows.Forms.DialogResult.OK) Then
+                    Return ReadPWResult.密码错误
+                End If
+            End Using
         End If
         Return ReadPWResult.密码正确
     End Function

@@ -1392,7 +1392,7 @@ Err_Flag:
       For i = 1 To Len(str)
 
         str_temp = Mid(str, i, 1)
-        If Asc(str_temp) >= 128 Or Asc(str_temp) < 0 Then
+        If AscW(str_temp) >= 128 Or AscW(str_temp) < 0 Then
           tempdata_H = InStr(StrWord, str_temp, CompareMethod.Text)   '字库文件
           If tempdata_H = 0 Then
             tempdata_H = &H20
@@ -1484,7 +1484,7 @@ Err_Flag:
     For i = 1 To Len(Name_Costom)
       tempstr = Mid(Name_Costom, i, 1)
       If tempstr = "" Then
-      ElseIf Asc(tempstr) < 0 Or Asc(tempstr) > 128 Then
+      ElseIf AscW(tempstr) < 0 Or AscW(tempstr) > 128 Then
         If InStr(StrWord, tempstr, CompareMethod.Text) = 0 Then
           str_error = str_error + tempstr
         Else

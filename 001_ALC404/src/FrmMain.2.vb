@@ -139,6 +139,7 @@ Partial Public Class FrmMain
                     Define.ReadWriteFlag = 1
                     fr.Enabled = False
                     fr.Enabled = True
+                    Define.ReadWriteFlag = 0
                     ALC404ToolStripMenuItem.PerformClick()
                 Else
                     ToolStripTextBox_configFileAddress.Text = ""
@@ -173,6 +174,7 @@ Partial Public Class FrmMain
         Define.ReadWriteFlag = 1
         fr.Enabled = False
         fr.Enabled = True
+        Define.ReadWriteFlag = 0
         ToolStripTextBox_configFileAddress.Text = ""
         ToolStripTextBox_configFileAddress.Visible = False
         ToolStripLabel_name_configFile.Visible = False
@@ -209,6 +211,7 @@ Partial Public Class FrmMain
         Define.ReadWriteFlag = 2
         fr.Enabled = False
         fr.Enabled = True
+        Define.ReadWriteFlag = 0
         Try
             fp = FreeFile()
             FileOpen(fp, configPC, OpenMode.Output)

@@ -57,6 +57,7 @@ Partial Public Class FrmMain
             ReadWriteFlag = 2       '告知扫描线程，进入配置相关操作
             fr.Enabled = False
             fr.Enabled = True
+            ReadWriteFlag = 0
             '先将配置信息读出然后写入文件中，再打印文件
 
             If (InitValue(1) = 0) Then
@@ -100,6 +101,8 @@ Partial Public Class FrmMain
 
                     ' Case labels are i minus 24, not i itself, so label 37 matches setting i =
                     ' 61. Since i is at most 549, a label can only match when it is 525 or less.
+                    ' A value past the end of its option list keeps the plain number built above.
+                    Try
                     Select Case i - 24
                         Case 0, 5, 7, 12, 16, 20, 29, 33, 36, 40, 44, 56, 75, 83, 86, 89, 92, 95, 98, 102, 106, 110, 116, 125, 129, 137, 147, 150, 153, 157, 183, 186, 189, 193, 219, 222, 225, 229, 254, 260, 266, 272, 278, 285, 292, 299, 306, 313, 320, 327, 328, 382
                             If (InitValue(1) = 0) Then   'Chinese
@@ -391,6 +394,8 @@ Partial Public Class FrmMain
                             gettext = GetName(i) & "=" & Format(IndataConfig(i) / 10, "0.0")
 
                     End Select
+                    Catch ex As IndexOutOfRangeException
+                    End Try
 
                     ' Each kept i maps to its own j, so no setting overwrites another's slot.
                     operates(j) = gettext

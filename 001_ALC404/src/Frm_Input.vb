@@ -28,8 +28,9 @@ Class Frm_Input
         End If
         ReadWriteFlag = 0
     End Sub
-    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closing always saves, so edits reach the table even without a flag 2 request.
+    Private Sub Frm_Input_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing always saves, so edits reach the table even without a flag 2 request. It saves
+        ' while closing, as Mono has cleared the label boxes' text once the form is closed.
         WriteValue()
     End Sub
     Private Sub Frm_Input_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
