@@ -13,6 +13,8 @@ if [ ! -f "$EXE" ] || [ ! -f "$DEVICE" ]; then
     dotnet build ALC404.sln
 fi
 
+bash stubs/printer.sh
+
 TMP=$(mktemp -d /tmp/alc404.XXXXXX)
 PIDS=()
 cleanup() {

@@ -100,4 +100,19 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PrintWritesEveryNamedSetting()
+        Dim file = Application.StartupPath + "\PrintConfigTemp.hgm"
+        ' The page setup dialog opens (it needs a printer, CUPS) and is cancelled.
+        Using answer As New MsgBoxAnswer(DialogResult.Cancel)
+            frm.打印PToolStripMenuItem.PerformClick()
+            Assert.Equal({"Page Setup"}, answer.Texts)
+        End Using
+        Dim lines = IO.File.ReadAllLines(file)
+        IO.File.Delete(file)
+        Assert.Equal("Controller Type=ALC404", lines(0))
+        Assert.Equal(Define.ConfigString_state_E(0) & "=" & Define.IndataConfig(0), lines(1))
+        Assert.Equal(503, lines.Length)
+    End Sub
+
 End Class

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Answers the program's modal message boxes while a test runs: each box's text is logged and the
 ''' button with the given result is clicked. Mono shows a box as a form of its own, MessageBoxForm.
+''' Other modal dialogs are closed with that result, their title logged.
 ''' </summary>
 Public Class MsgBoxAnswer
     Implements IDisposable
@@ -20,6 +21,10 @@ Public Class MsgBoxAnswer
             Texts.Add(CStr(field("msgbox_text")))
             Dim button = CType(field("buttons"), Button()).FirstOrDefault(Function(b) b IsNot Nothing AndAlso (b.DialogResult = Answer OrElse b.Text.Replace("&", "") = Answer.ToString()))
             If button IsNot Nothing Then button.PerformClick() Else box.Close()
+        Next
+        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.GetType().Name <> "MessageBoxForm").ToList()
+            Texts.Add(dialog.Text)
+            dialog.DialogResult = Answer
         Next
     End Sub
 
