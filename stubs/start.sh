@@ -2,7 +2,9 @@
 # Starts the program against the ALC404 device stand-in: two socat pseudo-terminal pairs, one behind
 # the serial port /dev/ttyUSB9 (listed by the program; needs root to create) and one behind the
 # USB_HID stand-in (its path in ALC404_USB_PORT), the device stand-in on their far ends, then the
-# program. Arguments go to the device stand-in, e.g. `stubs/start.sh -version 30 my.hgm`.
+# program. Arguments go to the device stand-in, e.g. `stubs/start.sh -version 30 my.hgm`; without
+# a *.hgm it starts from the program's factory defaults (stubs/ALC404Device/defaults.hgm, saved by
+# the program).
 # Everything started here is stopped when the program exits.
 set -eu
 cd "$(dirname "$0")/.."
@@ -32,7 +34,9 @@ for _ in $(seq 50); do
     sleep 0.1
 done
 
-mono "$DEVICE" "$@" "$TMP/serial-dev" "$TMP/usb-dev" &
+SEED=stubs/ALC404Device/defaults.hgm
+for arg in "$@"; do case "$arg" in *.hgm) SEED="";; esac; done
+mono "$DEVICE" "$@" $SEED "$TMP/serial-dev" "$TMP/usb-dev" &
 PIDS+=($!)
 
 # Mono's SerialPort cannot open a pseudo terminal (it sets DTR/RTS, which a pty refuses); the
