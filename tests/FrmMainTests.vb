@@ -115,4 +115,23 @@ Public Class FrmMainTests
         Assert.Equal(503, lines.Length)
     End Sub
 
+    ' Coil byte 0: bit 1 common warning, bit 2 shutdown, bit 3 trip; a warning wins.
+    <Fact>
+    Public Sub PollRaisesTheAlarmBannerOfCoilByte0()
+        Dim tick = GetType(FrmMain).GetMethod("TmrAlarm_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c In {({&H2, ParaSet.info_Text.警告报警}), ({&HC, ParaSet.info_Text.停机报警}), ({&H8, ParaSet.info_Text.跳闸停机})}
+            Using pty As New PtyPair("alc-alarm")
+                pty.Connect()
+                Dim coils(33) As Byte
+                coils(0) = CByte(c(0))
+                pty.Serve(New List(Of Byte()), 0, coils)
+                Define.WorkNum = 2
+                ALC404_MainF.ALC404_Main()
+                Assert.False(Define.ComData_Err)
+                tick.Invoke(frm, {Nothing, EventArgs.Empty})
+                Assert.Equal(ParaSet.info_Text_E(c(1)), frm.ToolStripStatusLabel_alarm.Text)
+            End Using
+        Next
+    End Sub
+
 End Class

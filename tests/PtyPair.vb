@@ -17,6 +17,8 @@ Public Class PtyPair
     Public Sub New(ByVal name As String, Optional ByVal openFar As Boolean = True)
         Port = "/tmp/" & name & Process.GetCurrentProcess().Id & "-prog"
         Far = "/tmp/" & name & Process.GetCurrentProcess().Id & "-dev"
+        IO.File.Delete(Port)
+        IO.File.Delete(Far)
         socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & far) With {.UseShellExecute = False})
         Dim until As Date = Now.AddSeconds(5)
         Do Until (IO.File.Exists(Port) And IO.File.Exists(Far)) Or Now > until
@@ -64,9 +66,10 @@ Public Class PtyPair
 
     ''' <summary>
     ''' Answers each function 3 request in the background with register values equal to their
-    ''' address, and each function 6 request with its echo, after delayMs; every request is logged.
+    ''' address, function 1 with the given coil bytes, and each function 6 request with its echo,
+    ''' after delayMs; every request is logged.
     ''' </summary>
-    Public Function Serve(ByVal log As List(Of Byte()), Optional ByVal delayMs As Integer = 0) As Threading.Thread
+    Public Function Serve(ByVal log As List(Of Byte()), Optional ByVal delayMs As Integer = 0, Optional ByVal coils() As Byte = Nothing) As Threading.Thread
         Dim t As New Threading.Thread(
             Sub()
                 Try
@@ -77,7 +80,9 @@ Public Class PtyPair
                         End SyncLock
                         Dim start As Integer = req(2) * 256 + req(3), count As Integer = req(4) * 256 + req(5)
                         Threading.Thread.Sleep(delayMs)
-                        If req(1) = 3 Then
+                        If req(1) = 1 Then
+                            Reply(New Byte() {req(0), 1, CByte(coils.Length)}.Concat(coils).ToArray())
+                        ElseIf req(1) = 3 Then
                             Dim r As New List(Of Byte) From {req(0), 3, CByte(count * 2)}
                             For k = 0 To count - 1
                                 r.Add(CByte(((start + k) >> 8) And &HFF))
