@@ -19,7 +19,9 @@ Public Class FrmMainTests
     Public Sub TreeHoldsEveryPageInTheCurrentLanguage()
         ' FrmMain_Load clears the designer's nodes before the first rebuild.
         frm.TreeView1.Nodes.Clear()
-        frm.TreeLanguage()
+        Define.InitValue(0) = ""
+        frm.ALC404ToolStripMenuItem.PerformClick()
+        Assert.Equal("ALC404", Define.InitValue(0))
         Assert.Equal({&H100000, &H101000, &H101100, &H101200, &H102000, &H102100, &H102200, &H102500, &H102600, &H102700,
                       &H103000, &H104000, &H104100, &H104200, &H104300, &H104400, &H105000, &H106000, &H107000, &H108000,
                       &H109000, &H109001, &H110000, &H111000, &H112000}, Tags(frm.TreeView1.Nodes).Distinct().OrderBy(Function(t) t))
@@ -132,6 +134,35 @@ Public Class FrmMainTests
                 Assert.Equal(ParaSet.info_Text_E(c(1)), frm.ToolStripStatusLabel_alarm.Text)
             End Using
         Next
+    End Sub
+
+    ' Technician 2's password: the current one first, then the new one twice.
+    <Fact>
+    Public Sub PermissionChangesAnOperatorPassword()
+        Define.OperatePW(0, 1) = "old"
+        Using answer As New MsgBoxAnswer
+            answer.Inputs.Enqueue("2") : answer.Inputs.Enqueue("old") : answer.Inputs.Enqueue("new") : answer.Inputs.Enqueue("new")
+            frm.操作权限ToolStripMenuItem.PerformClick()
+            Assert.Equal("new", Define.OperatePW(0, 1))
+            answer.Inputs.Enqueue("2") : answer.Inputs.Enqueue("new") : answer.Inputs.Enqueue("a") : answer.Inputs.Enqueue("b")
+            frm.操作权限ToolStripMenuItem.PerformClick()
+            answer.Inputs.Enqueue("2") : answer.Inputs.Enqueue("wrong")
+            frm.操作权限ToolStripMenuItem.PerformClick()
+            Assert.Equal("new", Define.OperatePW(0, 1))
+            Assert.Equal({ParaSet.info_Text_E(ParaSet.info_Text.密码输入不一致), ParaSet.info_Text_E(ParaSet.info_Text.密码错误或无权操作)},
+                         answer.Texts.Where(Function(t) t.EndsWith("!")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutAndOnlineUpdate()
+        Using answer As New MsgBoxAnswer
+            frm.AboutToolStripMenuItem.PerformClick()
+            ' Nothing answers at the update address here.
+            frm.在线更新ToolStripMenuItem.PerformClick()
+            Assert.StartsWith("ALC404  V", answer.Texts(0))
+            Assert.Equal(ParaSet.info_Text_E(ParaSet.info_Text.网络检测失败), answer.Texts(1))
+        End Using
     End Sub
 
 End Class
