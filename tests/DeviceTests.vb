@@ -12,8 +12,10 @@ Public Class DeviceTests
     Private ReadOnly answer As New MsgBoxAnswer
 
     Public Sub New()
-        Dim exe = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ALC404Device.exe")
-        device = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & serial.Far & " " & usb.Far) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        ' Seeded, as stubs/start.sh seeds it, from the program's factory defaults.
+        Dim dir = AppDomain.CurrentDomain.BaseDirectory
+        device = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(dir, "ALC404Device.exe") & """ """ & IO.Path.Combine(dir, "defaults.hgm") & """ " & serial.Far & " " & usb.Far) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        device.StandardOutput.ReadLine()
         device.StandardOutput.ReadLine()
         Environment.SetEnvironmentVariable("ALC404_USB_PORT", usb.Port)
         TestGlobals.Reset()
@@ -59,6 +61,21 @@ Public Class DeviceTests
         Assert.Equal({ParaSet.info_Text_E(ParaSet.info_Text.读取配置完成)}, answer.Texts)
         Assert.Equal("Input1", Define.Config_string_define_US(0))
         Assert.Equal(Define.ModConfig, Define.IndataConfig)
+    End Sub
+
+    ' Labels seeded from a saved file read back unchanged: the device holds them as the program
+    ' encodes them, font-table characters as &HFA-led pairs.
+    <Fact>
+    Public Sub SeededLabelsReadBackInBothLanguages()
+        ' The font table is the line between /* and */ of fonts.h.
+        Define.StrWord = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fonts.h"))(1)
+        Connect(serial.Port)
+        ReadConfiguration()
+        Assert.Equal("发动机温度", Define.Config_string_define_CN(5))
+        Assert.Equal("Engine Temp.", Define.Config_string_define_US(5))
+        Dim read = Define.IndataConfig.Skip(490).Take(10).ToArray()
+        ALC404.Common.Set_Str_Name(490, "发动机温度", 2)
+        Assert.Equal(Define.IndataConfig.Skip(490).Take(10).ToArray(), read)
     End Sub
 
     ' Over USB a boot picture chosen before goes out with the write, once.

@@ -18,6 +18,7 @@ Module Device
   Private ReadOnly Coils(33) As Byte
   Private ReadOnly Bulk(65535) As Byte
   Private ReadOnly Lock As New Object
+  Private ReadOnly Fonts As String = ReadFonts()
 
   Private Const Live As Integer = 1280       ' real-time block 1280-1423
   Private Const Clock As Integer = 1399      ' year, month, day, week, hour, minute, second
@@ -87,13 +88,43 @@ Module Device
     AddEvent(0, 7, t.AddDays(2).AddHours(5))
   End Sub
 
-  ' Space-padded ASCII, two characters a word, the first in the low byte.
+  ' A label as the program's Set_Str_Name stores it: ASCII bytes as they are, a character of the
+  ' font table as lead byte &HFA + index \ 256 and trail byte index Mod 256, any other as two
+  ' spaces; two bytes a word, the first in the low half, space-padded. A lead byte left in the last
+  ' place becomes a space.
   Private Sub Label(ByVal table() As UShort, ByVal addr As Integer, ByVal text As String, ByVal words As Integer)
-    text = text.PadRight(2 * words)
+    Dim bytes As New List(Of Integer)
+    For Each c As Char In text.Trim()
+      Dim n As Integer = Fonts.IndexOf(c)
+      If AscW(c) < 128 Then
+        bytes.Add(AscW(c))
+      ElseIf n >= 0 Then
+        bytes.AddRange({&HFA + n \ 256, n Mod 256})
+      Else
+        bytes.AddRange({&H20, &H20})
+      End If
+    Next
+    Do While bytes.Count < 2 * words
+      bytes.Add(&H20)
+    Loop
+    If bytes(2 * words - 1) >= &HFA Then bytes(2 * words - 1) = &H20
     For k As Integer = 0 To words - 1
-      table(addr + k) = CUShort(AscW(text(2 * k)) Or AscW(text(2 * k + 1)) << 8)
+      table(addr + k) = CUShort(bytes(2 * k) Or bytes(2 * k + 1) << 8)
     Next
   End Sub
+
+  ' The program's font table: fonts.h (copied beside this file) between /* and */, each field
+  ' trimmed, as the program's ReadWords collects it.
+  Private Function ReadFonts() As String
+    Dim table As String = ""
+    Dim inside As Boolean = False
+    For Each line As String In IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fonts.h"))
+      If line.Contains("*/") Then Exit For
+      If inside Then table &= String.Concat(line.Split(","c).Select(Function(f) f.Trim()))
+      If line.Contains("/*") Then inside = True
+    Next
+    Return table
+  End Function
 
   ' Event log at 0x6000: word 0 the record count ("start", up to 99), word 1 the next slot once
   ' the 99 slots are full ("end"), then 5 words per slot from 0x6002 (device.md 5.7).
@@ -150,9 +181,7 @@ Module Device
         If i < 440 Then
           Regs(ConfigRegister(i)) = CUShort(CInt(Val(value)) And &HFFFF)
         ElseIf i < 460 Then
-          If value.Trim().All(Function(c) AscW(c) < 128) Then
-            Label(Regs, If(i < 450, &H8000, &H9000) + 10 * ((i - 440) Mod 10), value.Trim(), 10)
-          End If
+          Label(Regs, If(i < 450, &H8000, &H9000) + 10 * ((i - 440) Mod 10), value, 10)
         ElseIf i < 480 Then
           Regs(&H8800 + i - 460) = CUShort(CInt(Val(value)) And &HFFFF)
         ElseIf i >= 490 AndAlso i < 510 Then
