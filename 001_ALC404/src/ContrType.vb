@@ -7,5 +7,5 @@ Public Class ContrType
     Public Const ALC704 As UInt16 = 704
     Public Const ALC704_Str As String = "ALC704"
     Public Const ALC708 As UInt16 = 708
-    Public Const ALC708_Str As String = "ALC704"
+    Public Const ALC708_Str As String = "ALC708"
 End Class
