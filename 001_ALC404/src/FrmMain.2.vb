@@ -301,6 +301,8 @@ Partial Public Class FrmMain
         Else
             If (Define.InitValue(0) = "ALC404") Then
                 Me.Text = "ALC404"
+            Else
+                Me.Text = Me.Text.Replace("  V" & Application.ProductVersion, "")
             End If
         End If
 
