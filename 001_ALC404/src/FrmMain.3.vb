@@ -103,7 +103,7 @@ Partial Public Class FrmMain
         ' process name is already running.
         If ProcessCount > 1 Then
             MsgBox(Info(info_Text.是否打开此应用程序))
-            Me.Close()
+            End
         End If
 
         ProcessName = Nothing
@@ -182,7 +182,7 @@ Partial Public Class FrmMain
         ' Any entry outside 1 to 254 falls back to 1. Non-numeric text also becomes 1, because
         ' Val gives 0. For example, "300" becomes 1, "abc" becomes 1, and "17" stays 17.
         ModAddr = IIf(Val(ToolStripTextBox_moduleAddress.Text) > 254 Or Val(ToolStripTextBox_moduleAddress.Text) < 1, 1, Val(ToolStripTextBox_moduleAddress.Text))
-        If ToolStripTextBox_moduleAddress.Text <> Str(ModAddr) Then
+        If ToolStripTextBox_moduleAddress.Text <> CStr(ModAddr) Then
             ToolStripTextBox_moduleAddress.Text = ModAddr
         End If
     End Sub
