@@ -68,9 +68,9 @@ Partial Public Class FrmMain
 
             If InitValue(0) = "ALC404" Then
                 For i = 0 To 549
-                    ' Raw values above 32768 are passed through Common.Cint16 before printing.
-                    ' 32768 itself and anything lower print as stored.
-                    If IndataConfig(i) > 32768 Then
+                    ' Raw values of 32768 and above are passed through Common.Cint16 before printing.
+                    ' Anything lower prints as stored.
+                    If IndataConfig(i) >= 32768 Then
                         gettext = GetName(i) & "=" & CStr(Common.Cint16(IndataConfig(i)))
                     Else
                         gettext = GetName(i) & "=" & CStr(IndataConfig(i))
@@ -458,11 +458,16 @@ Partial Public Class FrmMain
                 Dim ppvw As New PrintPreviewDialog() '实例化一个打印预览对话框
                 ppvw.Document = pd
                 ppvw.ShowDialog()
+                ppvw.Dispose()
             Else
+                psd.Dispose()
+                printFont.Dispose()
                 Exit Sub
             End If
+            psd.Dispose()
 
             streamToPrint.Close() '关闭流
+            printFont.Dispose()
 
         Catch ex As Exception
             ErrorInfo = ex
