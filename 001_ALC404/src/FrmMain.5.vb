@@ -24,7 +24,7 @@ Partial Public Class FrmMain
 
         ' Lines per page: two columns, each holding as many lines as fit in the margin height.
         ' E.g. margin height 900 and font height 18 give 50 per column, 100 per page.
-        PageCount = 2 * CInt(CSng((ev.MarginBounds.Height) / printFont.GetHeight(ev.Graphics)))
+        PageCount = 2 * CInt(Int(CSng((ev.MarginBounds.Height) / printFont.GetHeight(ev.Graphics))))
         ' Negating around Int rounds the page count up: 1836 at 100 lines per page gives 19. It
         ' stays 0 for any other module.
         If InitValue(0) = "ALC404" Then TotalPageCount = -Int(Val(-1836) / PageCount)
