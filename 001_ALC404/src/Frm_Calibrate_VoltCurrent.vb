@@ -454,15 +454,15 @@ Public Class Frm_Calibrate_VoltCurrent
                     ComCmd.WriteJZData = 6413
 
                 Case Button_pf1.Name
-                    JZDataBuf(0) = (NumericUpDown_pf1.Value * 100 * RXishu.Sensor(13)) / (Math.Abs(RValue.Sensor(13) - 1) + 1) + 100
+                    JZDataBuf(0) = (NumericUpDown_pf1.Value * 100 * RXishu.Sensor(13)) / (Math.Abs(RValue.Sensor(13) - 1) + 1)
                     ComCmd.WriteJZData = 6414
 
                 Case Button_pf2.Name
-                    JZDataBuf(0) = (NumericUpDown_pf2.Value * 100 * RXishu.Sensor(14)) / (Math.Abs(RValue.Sensor(14) - 1) + 1) + 100
+                    JZDataBuf(0) = (NumericUpDown_pf2.Value * 100 * RXishu.Sensor(14)) / (Math.Abs(RValue.Sensor(14) - 1) + 1)
                     ComCmd.WriteJZData = 6415
 
                 Case Button_pf3.Name
-                    JZDataBuf(0) = (NumericUpDown_pf3.Value * 100 * RXishu.Sensor(15)) / (Math.Abs(RValue.Sensor(15) - 1) + 1) + 100
+                    JZDataBuf(0) = (NumericUpDown_pf3.Value * 100 * RXishu.Sensor(15)) / (Math.Abs(RValue.Sensor(15) - 1) + 1)
                     ComCmd.WriteJZData = 6416
 
             End Select
