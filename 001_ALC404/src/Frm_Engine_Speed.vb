@@ -160,6 +160,7 @@ Public Class Frm_Engine_Speed
 
             Label_value_lostSpeedDelay.Text = Common.DisTime(TrackBar_lostSpeedDelay.Value, 1)
             Label_value_overShootDelay.Text = Common.DisTime(TrackBar_overShootDelay.Value, 1)
+            MultiNumericUpDown_ValueChanged(NumericUpDown_overShoot, EventArgs.Empty)
         Catch ex As Exception
             ' Text is the form caption, which prefixes the read-error message.
             MsgBox(Text & "   " & Common.Info(ParaSet.info_Text.读取配置数据错误))
@@ -182,6 +183,7 @@ Public Class Frm_Engine_Speed
             Case TrackBar_OS_Shutdown.Name
                 NumericUpDown_OS_Shutdown.Value = TrackBar_OS_Shutdown.Value
                 Label_value_OS_Shutdown.Text = TrackBar_OS_Shutdown.Value & "%(" & Format(Val(Define.IndataConfig(23)) * TrackBar_OS_Shutdown.Value / 100, "0") & "r/min)"
+                MultiNumericUpDown_ValueChanged(NumericUpDown_overShoot, EventArgs.Empty)
 
             Case TrackBar_OS_ShutdownDelay.Name
                 NumericUpDown_OS_ShutdownDelay.Value = TrackBar_OS_ShutdownDelay.Value
@@ -291,8 +293,8 @@ Public Class Frm_Engine_Speed
                 '返回过冲速度
                 overShootPercentSpeed = overShootPercentSpeed + speedSet
 
-                ' This label is recomputed only when the overshoot value changes. Moving the
-                ' over-speed shutdown threshold alone leaves it as it was.
+                ' This label is recomputed when the overshoot value changes, when the over-speed
+                ' shutdown threshold moves, and after the values are read.
                 Label_value_overShoot.Text = NumericUpDown_overShoot.Value & "%(" & Format(overShootPercentSpeed, "0") & "r/min)"
 
             Case NumericUpDown_overShootDelay.Name
