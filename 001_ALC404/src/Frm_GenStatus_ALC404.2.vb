@@ -121,6 +121,8 @@ Partial Public Class Frm_GenStatus_ALC404
             PictureBox_key_stop.Image = My.Resources.Resources._stop
 
             PictureBox_led_autoRemoteStart.Image = My.Resources.Resources.Led_Q_gray
+            PictureBox_led_autoScheduledStart.Image = My.Resources.Resources.Led_Q_gray
+            PictureBox_led_autoSunsetStart.Image = My.Resources.Resources.Led_Q_gray
             PictureBox_led_manu.Image = My.Resources.Resources.Led_Q_gray
             PictureBox_led_stop.Image = My.Resources.Resources.Led_Q_gray
 
