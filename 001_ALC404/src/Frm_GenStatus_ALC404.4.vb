@@ -259,7 +259,8 @@ Partial Public Class Frm_GenStatus_ALC404
                 PictureBox_key_Sunset.MouseLeave,
                 PictureBox_key_manu.MouseLeave,
                 PictureBox_key_lightOn.MouseLeave,
-                PictureBox_key_lightOff.MouseLeave
+                PictureBox_key_lightOff.MouseLeave,
+                PictureBox_key_reset.MouseLeave
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.BackColor = Color.Transparent
     End Sub
