@@ -254,14 +254,14 @@ Partial Public Class Frm_GenStatus_ALC404
         ' Ten words are decoded, so a name is built from at most 20 bytes or table entries.
         For i = 0 To 9
             If str = "可编程传感器1" Then
-                ' The start register depends on which sensor is named, at ModConfig(545), 546 or
-                ' 547 plus i. If str matches none of the three names, temp5 keeps its last value
+                ' The start register depends on which sensor is named, at ModConfig(545), 555 or
+                ' 565 plus i. If str matches none of the three names, temp5 keeps its last value
                 ' and no label is set below.
                 temp5 = ModConfig(545 + i)
             ElseIf str = "可编程传感器2" Then
-                temp5 = ModConfig(546 + i)
+                temp5 = ModConfig(555 + i)
             ElseIf str = "可编程传感器3" Then
-                temp5 = ModConfig(547 + i)
+                temp5 = ModConfig(565 + i)
             End If
             ' Each config word holds two bytes in swapped order, so they are swapped back first;
             ' for example, a stored &H3412 becomes temp1 = &H1234, giving a first byte of &H12 and
