@@ -21,6 +21,7 @@ Partial Public Class Frm_Gens
                     Define.IndataConfig(101) = TrackBar_ratedVolt.Value
                     Define.IndataConfig(102) = TrackBar_ratedFreq.Value
                     Define.IndataConfig(103) = TrackBar_loadVolt.Value
+                    Define.IndataConfig(104) = TrackBar_transientDelay.Value
                     Define.IndataConfig(105) = TrackBar_loadFreq.Value
                     ' Checkboxes are stored as 1 or 0. PT primary and secondary are still written
                     ' when the box is unchecked and the panel is disabled.
