@@ -36,6 +36,19 @@ Public Class ConfigPagesTests
         Assert.Equal(CUShort(999), Define.IndataConfig(433))
     End Sub
 
+    ' The basic generator page keeps its transient delay, in tenths of a second, in word 104.
+    <Fact>
+    Public Sub GensTransientDelayRoundTripsWord104()
+        TestGlobals.Reset()
+        Define.IndataConfig(104) = 25
+        Define.Tag_treeview = &H102000
+        Dim f = Page(Of Frm_Gens)("1")
+        Assert.Equal("2.5", Ctl(Of Label)(f, "Label_value_transientDelay").Text)
+        Ctl(Of NumericUpDown)(f, "NumericUpDown_transientDelay").Value = 4.5D
+        f.Close()
+        Assert.Equal(CUShort(45), Define.IndataConfig(104))
+    End Sub
+
     <Fact>
     Public Sub TimerStartKeepsMinutesOfTheDayAndCustomSlots()
         Define.IndataConfig = New UInt16(879) {}

@@ -196,6 +196,7 @@ Partial Public Class Frm_Gens
                     TrackBar_ratedVolt.Value = IndataConfig(101)
                     TrackBar_ratedFreq.Value = IndataConfig(102)
                     TrackBar_loadVolt.Value = IndataConfig(103)
+                    TrackBar_transientDelay.Value = IndataConfig(104)
                     TrackBar_loadFreq.Value = IndataConfig(105)
                     CheckBox_PT.Checked = (IndataConfig(107) <> 0)
                     TrackBar_PT_primary.Value = IndataConfig(108)
