@@ -479,7 +479,7 @@ Class Frm_Input
 #End Region
     '***********************************************************************************
 #Region "LostFocus失去焦点时发生"
-    Private Sub ComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_string_input4.Click, ComboBox_string_input3.Click, ComboBox_string_input2.Click, ComboBox_string_input1.Click
+    Private Sub ComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_string_input5.Click, ComboBox_string_input4.Click, ComboBox_string_input3.Click, ComboBox_string_input2.Click, ComboBox_string_input1.Click
         Dim dd As ComboBox = CType(sender, ComboBox)
         If dd.Text <> info_Text_C(47) And dd.Text <> info_Text_E(47) Then
             Exit Sub
