@@ -158,6 +158,13 @@ Public Class Frm_Loads
         Panel_lowFuelLevel_lightOff.Enabled = CheckBox_lowFuelLevel_lightOff.Checked
     End Sub
 
+    Private Function IsHallSensor() As Boolean
+        If BitByteN(RealTimeByteData(28), 2) Then
+            Return IndataConfig(415) = 4
+        End If
+        Return IndataConfig(98) = 4
+    End Function
+
     Private Sub ReadValue()
         Try
             If InitValue(0) = "ALC404" Then
@@ -220,7 +227,7 @@ Public Class Frm_Loads
             TrackBar_lowFuelLevel_delay.Value = IndataConfig(152)
             TrackBar_lowFuelLevel_lightOnNum.Value = IndataConfig(148)
 
-            If IndataConfig(98) = 4 Then
+            If IsHallSensor() Then
                 ' With a Hall sensor the value is a rating in amps. Otherwise it is shown as a
                 ' ratio to 5.
                 Label_value_CT.Text = TrackBar_CT.Value & "A"
@@ -290,7 +297,7 @@ Public Class Frm_Loads
         Select Case track.Name
             Case TrackBar_CT.Name
                 NumericUpDown_CT.Value = track.Value
-                If IndataConfig(98) = 4 Then
+                If IsHallSensor() Then
                     Label_value_CT.Text = track.Value & "A"
                 Else
                     Label_value_CT.Text = track.Value & "/5"
