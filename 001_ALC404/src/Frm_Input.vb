@@ -410,7 +410,7 @@ Class Frm_Input
                 ' Characters with AscW below 247, or with Asc equal to 128, are skipped.
                 If Asc(Temp) = 128 Or AscW(Temp) < 247 Then
                 Else
-                    If InStr(StrWord, Temp, CompareMethod.Text) = 0 Or InStr(OtherStrWord, Temp, CompareMethod.Text) Or InStr(LabelStrWord, Temp, CompareMethod.Text) Then
+                    If (InStr(StrWord, Temp, CompareMethod.Text) = 0 Or InStr(OtherStrWord, Temp, CompareMethod.Text) <> 0) And InStr(LabelStrWord, Temp, CompareMethod.Text) = 0 Then
                         LabelStrWord = LabelStrWord & Temp
                         ' Adding 65536 forces five hex digits, so Mid always returns four with
                         ' leading zeros. AscW 247 gives 65783, hex 100F7, kept as "00F7".

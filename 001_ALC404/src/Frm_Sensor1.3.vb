@@ -429,8 +429,8 @@ Partial Public Class Frm_Sensor1
                     If Asc(temp) = 128 Or AscW(temp) < 247 Then
 
                     ElseIf (InStr(StrWord, temp, CompareMethod.Text) = 0 Or _
-                            InStr(OtherStrWord, temp, CompareMethod.Text) <> 0) Or _
-                                InStr(LabelStrWord, temp, CompareMethod.Text) <> 0 Then
+                            InStr(OtherStrWord, temp, CompareMethod.Text) <> 0) And _
+                                InStr(LabelStrWord, temp, CompareMethod.Text) = 0 Then
 
 
                         ' LabelStrWord and LabelStrWordUcode grow in step, one character and one
