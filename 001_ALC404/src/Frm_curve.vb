@@ -52,10 +52,15 @@ Public Class Frm_curve
         YNums = New NumericUpDown() {Y_NumericUpDown1, Y_NumericUpDown2, Y_NumericUpDown3, Y_NumericUpDown4, Y_NumericUpDown5, Y_NumericUpDown6, Y_NumericUpDown7, Y_NumericUpDown8}
 
         ' This must run before Refurbish_display fills the fields, since a Y below Minimum would
-        ' throw there. Types 0 and 3 allow values down to -50; the others stop at 0.
+        ' throw there. Types 0 and 3 allow values down to -50, type 1 down to -60 as the drag
+        ' allows; the others stop at 0.
         If (Curve_Type = 0) Or (Curve_Type = 3) Then
             For Each nud As NumericUpDown In YNums
                 nud.Minimum = -50
+            Next
+        ElseIf Curve_Type = 1 Then
+            For Each nud As NumericUpDown In YNums
+                nud.Minimum = -60
             Next
         Else
             For Each nud As NumericUpDown In YNums
@@ -94,7 +99,7 @@ Public Class Frm_curve
             If Ymin > ParaSet.DisCurve.Points(i).Y Then Ymin = ParaSet.DisCurve.Points(i).Y
 
             ' Setting Value throws if the number lies outside the field's Minimum and Maximum.
-            ' That range is 0 to 65535 for X, and -50 or 0 up to 65535 for Y as set in Load.
+            ' That range is 0 to 65535 for X, and -60, -50 or 0 up to 65535 for Y as set in Load.
             XNums(i).Value = ParaSet.DisCurve.Points(i).X
             YNums(i).Value = ParaSet.DisCurve.Points(i).Y
 
@@ -163,9 +168,9 @@ Public Class Frm_curve
                 tmps.ValueLists.Items(0).Value(CurrentPoint) = Format(tmps.XScreenToValue(e.x), "0")
             End If
             ' Stops the point at its neighbours' X, so the curve stays ordered from left to right.
-            If (CurrentPoint > 0) And (tmps.ValueLists.Items(0).Value(CurrentPoint - 1) > Format(tmps.XScreenToValue(e.x), "0")) Then
+            If (CurrentPoint > 0) AndAlso (tmps.ValueLists.Items(0).Value(CurrentPoint - 1) > Format(tmps.XScreenToValue(e.x), "0")) Then
                 tmps.ValueLists.Items(0).Value(CurrentPoint) = tmps.ValueLists.Items(0).Value(CurrentPoint - 1)
-            ElseIf (CurrentPoint < 15) And (tmps.ValueLists.Items(0).Value(CurrentPoint + 1) < Format(tmps.XScreenToValue(e.x), "0")) Then
+            ElseIf (CurrentPoint < 7) AndAlso (tmps.ValueLists.Items(0).Value(CurrentPoint + 1) < Format(tmps.XScreenToValue(e.x), "0")) Then
                 tmps.ValueLists.Items(0).Value(CurrentPoint) = tmps.ValueLists.Items(0).Value(CurrentPoint + 1)
             End If
 
