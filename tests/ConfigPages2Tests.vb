@@ -34,18 +34,18 @@ Public Class ConfigPages2Tests
         Assert.Equal(New UInt16() {0, 150, 170, 12, 1, 100, 3}, Define.IndataConfig.Skip(91).Take(7).ToArray())
     End Sub
 
-    ' Output 4 (words 324-330) keeps key, period, delay, hold at +1..+4, its active type at +5
-    ' (Frm_Out_Relay's word) and break detection at +6.
+    ' Output 4 (words 324-330) keeps its active type at +1 (Frm_Out_Relay's word), then key,
+    ' period, delay, hold and break detection at +2..+6, as every output does.
     <Fact>
     Public Sub OutDelayUserMapsOutput4ByName()
-        Dim words() As UInt16 = {0, 2, 10, 15, 60, 1, 1}
+        Dim words() As UInt16 = {0, 1, 2, 10, 15, 60, 1}
         Array.Copy(words, 0, Define.IndataConfig, 324, 7)
         Dim f As New Frm_Out_Delay_User
         f.Show()
         Ctl(Of System.Windows.Forms.NumericUpDown)(f, "NumericUpDown_delay_output4").Value = 2.5D
         Ctl(Of System.Windows.Forms.NumericUpDown)(f, "NumericUpDown_hold_output1").Value = 30
         f.Close()
-        Assert.Equal(New UInt16() {0, 2, 10, 25, 60, 1, 1}, Define.IndataConfig.Skip(324).Take(7).ToArray())
+        Assert.Equal(New UInt16() {0, 1, 2, 10, 25, 60, 1}, Define.IndataConfig.Skip(324).Take(7).ToArray())
         Assert.Equal(CUShort(30), Define.IndataConfig(308))
     End Sub
     ' The label typed into an input's box is kept when the page closes.
