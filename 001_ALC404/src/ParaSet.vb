@@ -1075,7 +1075,7 @@ Module ParaSet
     ''' Seven load-switch states. ATSStatus below is a separate six-entry list with its own order.
     ''' </summary>
     Public ATSState_C() As String = {"负载断开", "负载合闸延时", "负载合闸", "负载合闸失败", "负载分闸延时", "负载分闸", "负载分闸失败"}
-    Public ATSState_E() As String = {"Close Load", "Wait Load Close", "Load Breaker Closed", "Fail To Close", "Wait Load Open", "Load Breaker Opend", "Fail To Open"}
+    Public ATSState_E() As String = {"Load Disconnected", "Wait Load Close", "Load Breaker Closed", "Fail To Close", "Wait Load Open", "Load Breaker Opend", "Fail To Open"}
     Public GensStatus_C() As String = { _
    "待机", _
    "开机预热延时", _
@@ -1197,7 +1197,7 @@ Module ParaSet
     ''' table must stay at eight.
     ''' </summary>
     Public ShutDown1_C() As String = {"紧急停机报警", "温度高报警停机", "油压低报警停机", "灯故障报警停机", "欠压开机充电超时停机", "保留", "保留", "超速报警停机"}
-    Public ShutDown1_TW() As String = {"紧急停机报警", "温度高报警停机", "油压低报警停机", "灯故障报警停机", "保留", "保留", "保留", "超速报警停机"}
+    Public ShutDown1_TW() As String = {"紧急停机报警", "温度高报警停机", "油压低报警停机", "灯故障报警停机", "欠压开机充电超时停机", "保留", "保留", "超速报警停机"}
     Public ShutDown1_E() As String = {"Emergency Stop", "High Temp. Shutdown", "Low Oil Press Shutdown", "Light Fault Shutdown", "BatteryU ChargeTimeout", "Reserved", "Reserved", "Over Speed Shutdown"}
     Public ShutDown2_C() As String = {"欠速报警停机 ", "速度信号丢失报警停机", "发电过频报警停机", "发电欠频报警停机", "发电过压报警停机", "发电欠压报警停机", "发电过流报警停机", "起动失败报警停机"}
     Public ShutDown2_TW() As String = {"欠速报警停机 ", "速度信号丢失报警停机", "发电过频报警停机", "发电欠频报警停机", "发电过压报警停机", "发电欠压报警停机", "发电过流报警停机", "起动失败报警停机"}
