@@ -31,6 +31,7 @@ Public Class SharedFunTests
     Public Sub TemperatureAndPressureConversions()
         Assert.Equal("25°C , 77°F", NorleNix.SharedFun.GetTempValue(25))
         Assert.Equal("-10°C , 14°F", NorleNix.SharedFun.GetTempValue(65526))
+        Assert.Equal("-18°C , 0°F", NorleNix.SharedFun.GetTempValue(65518))
         Assert.Equal("++++°C , ++++°F", NorleNix.SharedFun.GetTempValue(&H7FFF))
         Assert.Equal("25 °C", NorleNix.SharedFun.GetTempValue(25, 1))
         Assert.Equal("250kPa , 2.50 Bar , 36.25 Psi", NorleNix.SharedFun.GetPressValue(250))

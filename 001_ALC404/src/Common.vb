@@ -1537,7 +1537,7 @@ Err_Flag:
         ElseIf Data_Num = &H7FFE Then
           Return "####°C,####°F"
         Else
-          Return Cint16(Data_Num) & "°C," & Format(32 + Cint16(Data_Num) * 1.8, "###") & "°F" '求与显示
+          Return Cint16(Data_Num) & "°C," & Format(32 + Cint16(Data_Num) * 1.8, "0;-0;0") & "°F" '求与显示
         End If
       Case 2
         If Data_Num = &H7FFF Then
@@ -1601,13 +1601,13 @@ Err_Flag:
   Public Function Unit_Signed(ByVal i As Integer, ByVal Val As Integer) As String
     Select Case i
       Case 0, 1
-        Return Val & "°C(" & Format(32 + Val * 1.8, "###") & "°F)"
+        Return Val & "°C(" & Format(32 + Val * 1.8, "0;-0;0") & "°F)"
       Case 2
         Return Val & "kPa(" & Format(Val * 0.145, "0.00") & "Psi," & Format(Val / 100, "0.00") & "Bar)"
       Case 3
         Return Val & "%"
     End Select
-    Return Val & "°C(" & Format(32 + Val * 1.8, "###") & "°F)"
+    Return Val & "°C(" & Format(32 + Val * 1.8, "0;-0;0") & "°F)"
   End Function
 
   ''' <summary>

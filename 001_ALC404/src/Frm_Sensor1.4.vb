@@ -137,14 +137,14 @@ Partial Public Class Frm_Sensor1
                 Me.NumericUpDown_lowerLimitWarn_setVal.Maximum = 1000
                 Me.NumericUpDown_lowerLimitWarnReturn.Maximum = 1000
 
-                ' °F = 32 + °C × 1.8, rounded by "###". For example, 100°C shows as 212°F and 37°C
+                ' °F = 32 + °C × 1.8, rounded by "0;-0;0". For example, 100°C shows as 212°F and 37°C
                 ' (98.6) shows as 99°F.
-                Me.Label_value_upperLimitShutdown_setVal.Text = CStr(Me.TrackBar_upperLimitShutdown_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_upperLimitShutdown_setVal.Value * 1.8, "###") + "°F)"
-                Me.Label_value_upperLimitWarn_setVal.Text = CStr(Me.TrackBar_upperLimitWarn_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_upperLimitWarn_setVal.Value * 1.8, "###") + "°F)"
-                Me.Label_value_upperLimitWarnReturn.Text = CStr(Me.TrackBar_upperLimitWarnReturn.Value) + "°C(" + Format(32 + Me.TrackBar_upperLimitWarnReturn.Value * 1.8, "###") + "°F)"
-                Me.Label_value_lowerLimitShutdown_setVal.Text = CStr(Me.TrackBar_lowerLimitShutdown_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_lowerLimitShutdown_setVal.Value * 1.8, "###") + "°F)"
-                Me.Label_value_lowerLimitWarn_setVal.Text = CStr(Me.TrackBar_lowerLimitWarn_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_lowerLimitWarn_setVal.Value * 1.8, "###") + "°F)"
-                Me.Label_value_lowerLimitWarnReturn.Text = CStr(Me.TrackBar_lowerLimitWarnReturn.Value) + "°C(" + Format(32 + Me.TrackBar_lowerLimitWarnReturn.Value * 1.8, "###") + "°F)"
+                Me.Label_value_upperLimitShutdown_setVal.Text = CStr(Me.TrackBar_upperLimitShutdown_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_upperLimitShutdown_setVal.Value * 1.8, "0;-0;0") + "°F)"
+                Me.Label_value_upperLimitWarn_setVal.Text = CStr(Me.TrackBar_upperLimitWarn_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_upperLimitWarn_setVal.Value * 1.8, "0;-0;0") + "°F)"
+                Me.Label_value_upperLimitWarnReturn.Text = CStr(Me.TrackBar_upperLimitWarnReturn.Value) + "°C(" + Format(32 + Me.TrackBar_upperLimitWarnReturn.Value * 1.8, "0;-0;0") + "°F)"
+                Me.Label_value_lowerLimitShutdown_setVal.Text = CStr(Me.TrackBar_lowerLimitShutdown_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_lowerLimitShutdown_setVal.Value * 1.8, "0;-0;0") + "°F)"
+                Me.Label_value_lowerLimitWarn_setVal.Text = CStr(Me.TrackBar_lowerLimitWarn_setVal.Value) + "°C(" + Format(32 + Me.TrackBar_lowerLimitWarn_setVal.Value * 1.8, "0;-0;0") + "°F)"
+                Me.Label_value_lowerLimitWarnReturn.Text = CStr(Me.TrackBar_lowerLimitWarnReturn.Value) + "°C(" + Format(32 + Me.TrackBar_lowerLimitWarnReturn.Value * 1.8, "0;-0;0") + "°F)"
 
                 Me.Label_range_upperLimitShutdown_setVal.Text = "(0-" + CStr(Me.TrackBar_upperLimitShutdown_setVal.Maximum) + ")°C"
                 Me.Label_range_upperLimitWarn_setVal.Text = "(0-" + CStr(Me.TrackBar_upperLimitWarn_setVal.Maximum) + ")°C"

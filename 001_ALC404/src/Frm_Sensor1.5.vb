@@ -123,7 +123,7 @@ Partial Public Class Frm_Sensor1
             Case 0, 1
                 ' For example, 100 gives "100°C(212°F)". The Fahrenheit part is rounded to whole
                 ' degrees.
-                Return Val & "°C" & "(" & Format(32 + Val * 1.8, "###") & "°F)"
+                Return Val & "°C" & "(" & Format(32 + Val * 1.8, "0;-0;0") & "°F)"
             Case 2
                 ' For example, 200 gives "200kPa(29.00Psi,2.00Bar)": kPa times 0.145 for Psi, and
                 ' kPa divided by 100 for Bar.
@@ -132,7 +132,7 @@ Partial Public Class Frm_Sensor1
                 Return Val & "%"
             ' Any type other than 2 or 3 uses the same Celsius form as 0 and 1.
             Case Else
-                Return Val & "°C" & "(" & Format(32 + Val * 1.8, "###") & "°F)"
+                Return Val & "°C" & "(" & Format(32 + Val * 1.8, "0;-0;0") & "°F)"
         End Select
     End Function
 #End Region

@@ -61,7 +61,7 @@ Public Class SharedFun
             If GetMonitorValue(TempValue) = "++++" Or GetMonitorValue(TempValue) = "####" Or GetMonitorValue(TempValue) = "HHHH" Or GetMonitorValue(TempValue) = "LLLL" Then
                 Return GetMonitorValue(TempValue) & "°C , " & GetMonitorValue(TempValue) & "°F"
             Else
-                Return GetMonitorValue(TempValue) & "°C , " & Format((32 + Cint16(TempValue) * 1.8), "###") & "°F"
+                Return GetMonitorValue(TempValue) & "°C , " & Format((32 + Cint16(TempValue) * 1.8), "0;-0;0") & "°F"
             End If
         End If
     End Function
