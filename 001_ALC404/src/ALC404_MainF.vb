@@ -276,7 +276,7 @@ Module ALC404_MainF
                         Exit Sub
                     End If
                     ControlType = InData(0)
-                    If (ControlType = 404) Then
+                    If (ControlType = ContrType.ALC404) Then
                         If Not ReadWriteData(ModAddr, 3, 1280, 143, 0) Then
                             WorkNum = 0
                             Exit Sub
@@ -285,7 +285,7 @@ Module ALC404_MainF
                             RealTimeData(i) = InData(i)
                         Next
                     End If  '根据RealTime的数据确定控制器类型
-                    If (ControlType = 404) Then
+                    If (ControlType = ContrType.ALC404) Then
                         InitValue(0) = "ALC404"
                         FrmMain.ALC404ToolStripMenuItem.Checked = True
                         FrmMain.TreeLanguage()
@@ -293,7 +293,7 @@ Module ALC404_MainF
                     End If  '目前用于选择传感器的状态
                 End If
             Case 3
-                If (ControlType = 404) Then
+                If (ControlType = ContrType.ALC404) Then
 
                     ' The 16 * 17 = 272 bits fill the 34 bytes copied into BitData.
                     If (Not ReadWriteData(ModAddr, 1, &H0, 16 * 17, 0)) Then
@@ -337,11 +337,11 @@ Module ALC404_MainF
                     ' The title is updated only when Tag_treeview is at least 1024 * 1024 + 64 *
                     ' 1024 = 1114112.
                     If (Tag_treeview >= (1024 * 1024 + 64 * 1024)) Then
-                        If (RealTimeData(118) = 704) Then
+                        If (RealTimeData(118) = ContrType.ALC704) Then
                             FrmMain.Text = "ALC704" & "  V" & System.Windows.Forms.Application.ProductVersion
-                        ElseIf (RealTimeData(118) = 708) Then
+                        ElseIf (RealTimeData(118) = ContrType.ALC708) Then
                             FrmMain.Text = "ALC708" & "  V" & System.Windows.Forms.Application.ProductVersion
-                        ElseIf (RealTimeData(118) = 404) Then
+                        ElseIf (RealTimeData(118) = ContrType.ALC404) Then
                             FrmMain.Text = "ALC404" & "  V" & System.Windows.Forms.Application.ProductVersion
                         Else
                             FrmMain.Text = IIf(InitValue(1) = 0, "型号检测中", "Type is checking ") & "  V" & System.Windows.Forms.Application.ProductVersion
@@ -352,7 +352,7 @@ Module ALC404_MainF
                         FrmMain.Text = IIf(InitValue(1) = 0, "型号检测中", "Type is checking ") & "  V" & System.Windows.Forms.Application.ProductVersion
                     End If
                 End If
-                If ControlType <> 704 Or ControlType <> 708 Or ControlType <> 404 Then
+                If ControlType <> ContrType.ALC704 Or ControlType <> ContrType.ALC708 Or ControlType <> ContrType.ALC404 Then
                     Exit Sub
                 End If
                 If WorkNum = 3 And ComCmd.RemoteControl = 0 Then
@@ -395,9 +395,9 @@ Module ALC404_MainF
                 ControlType = InData(0)
                 ' Types 704 and 708 both select the ALC704 tables, and any other type falls back
                 ' to ALC404.
-                If (ControlType = 708) Then
+                If (ControlType = ContrType.ALC708) Then
                     InitValue(0) = "ALC704"
-                ElseIf (ControlType = 704) Then
+                ElseIf (ControlType = ContrType.ALC704) Then
                     InitValue(0) = "ALC704"
                 Else
                     InitValue(0) = "ALC404"
@@ -516,7 +516,7 @@ Module ALC404_MainF
                         InData.CopyTo(ModConfig, 0)
                         config_to_string(1)
                         AlarmName()
-                        If (ControlType = 404) Then
+                        If (ControlType = ContrType.ALC404) Then
                             InitValue(0) = "ALC404"
                             FrmMain.ALC404ToolStripMenuItem.Checked = True
                             FrmMain.TreeLanguage()

@@ -79,7 +79,7 @@ ErrFlag:
     If OpenCom() = False Then
       Return OK
     End If
-    If ControlType = 404 Then
+    If ControlType = ContrType.ALC404 Then
       If ReadWriteData(ModAddr, 3, &H1000, 18) = True Then
         If ComCmd.WConfig = False Then
           FrmMain.ToolStripProgressBar1.Value = 10
@@ -1737,7 +1737,7 @@ Err_Flag:
         Case Else
       End Select
     Else
-      If RealTimeData(&H76) = 404 Then
+      If RealTimeData(&H76) = ContrType.ALC404 Then
         ConName = "ALC404"
       Else
         ConName = "ALC" & RealTimeData(&H76)
@@ -1758,7 +1758,7 @@ Err_Flag:
       MonitoringControl = New Controller
       SetMonitoringControl()
     Else
-      If RealTimeData(&H76) = 404 Then
+      If RealTimeData(&H76) = ContrType.ALC404 Then
         If MonitoringControl.ConName <> "ALC404" Then
           SetMonitoringControl()
         End If

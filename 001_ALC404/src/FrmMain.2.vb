@@ -293,7 +293,7 @@ Partial Public Class FrmMain
         ' Tags from &H110000 upward are monitoring and calibration pages, so the title comes from
         ' the live model reading; lower tags use the model of the loaded file.
         If Define.Tag_treeview >= &H110000 Then  'If the tag is greater than or equal to 1114112
-            If (Define.RealTimeData(118) = 404) Then
+            If (Define.RealTimeData(118) = ContrType.ALC404) Then
                 Me.Text = "ALC404"
             Else
                 Me.Text = IIf(Define.InitValue(1) = 0, "型号检测中", "Type is checking ")

@@ -386,7 +386,7 @@ Partial Public Class FrmMain
                 ToolStripButton_writeConfig.Enabled = True              '写配置
                 写入配置WToolStripMenuItem.Enabled = True                   '写配置
 
-                If ControlType = 404 Then
+                If ControlType = ContrType.ALC404 Then
                     ' The read-config offer appears only once. FirstConnect is set whether the
                     ' user accepts or declines.
                     If (FirstConnect = False) Then
@@ -424,7 +424,7 @@ Partial Public Class FrmMain
         If NorleNix.Common.ComData_Err Then
             ToolStripStatusLabel_alarm.Visible = False
 
-        ElseIf ControlType = 404 Then '404面板、模块
+        ElseIf ControlType = ContrType.ALC404 Then '404面板、模块
 
             '工具条的面板状态
             With ToolStripStatusLabel_alarm
