@@ -42,9 +42,9 @@ Public Class Frm_curve
             Button_CANCEL.Text = "Cancel"
             Button_UNIT.Text = "Unit"
         Else
-            Button_OK.Text = CStr("确定")
-            Button_CANCEL.Text = CStr("取消")
-            Button_UNIT.Text = CStr("单位")
+            Button_OK.Text = "确定"
+            Button_CANCEL.Text = "取消"
+            Button_UNIT.Text = "单位"
 
         End If
 
