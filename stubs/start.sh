@@ -9,7 +9,7 @@
 set -eu
 cd "$(dirname "$0")/.."
 
-EXE=001_ALC404/src/bin/Debug/net48/ALC404.exe
+EXE=ALC404/src/bin/Debug/net48/ALC404.exe
 DEVICE=stubs/ALC404Device/bin/Debug/net48/ALC404Device.exe
 if [ ! -f "$EXE" ] || [ ! -f "$DEVICE" ]; then
     dotnet build ALC404.sln
