@@ -2,7 +2,7 @@
 ''' The output fields Frm_Out_Relay leaves alone, as a dialog its button opens. Output n (1-7) at
 ''' 303 + ALC404_Config_Output member, mapped by name:
 ''' 输出按键 = ParaSet.Key_Output index (0-6); 有效时间段 = ParaSet.EngState index (0-16, the list the
-''' print-out uses for this field, FrmMain.4.vb); 延时输出时间 in 0.1 s (0-36000, printed /10
+''' print-out uses for this field, FrmMain.Print.vb); 延时输出时间 in 0.1 s (0-36000, printed /10
 ''' there); 持续输出时间 in s (0-3600); 断线检测 0/1.
 ''' </summary>
 Public Class Frm_Out_Delay_User
