@@ -182,26 +182,14 @@ Public Class Frm_Loads
 
             ' The status bit decides which config entry, 415 or 98, selects the sensor type. A
             ' value of 4 there switches the CT row to Hall sensor wording in amps.
-            If BitByteN(RealTimeByteData(28), 2) Then
-                If IndataConfig(415) = 4 Then
-                    If InitValue(1) = 0 Then
-                        Label_name_CT.Text = "霍尔电流传感器规格"
-                    Else
-                        Label_name_CT.Text = "Hall Current Sensor"
-                    End If
-                    Label_unit_CT.Text = "A"
-                    Label_range_CT.Text = "(5-6000)A"
+            If IsHallSensor() Then
+                If InitValue(1) = 0 Then
+                    Label_name_CT.Text = "霍尔电流传感器规格"
+                Else
+                    Label_name_CT.Text = "Hall Current Sensor"
                 End If
-            Else
-                If IndataConfig(98) = 4 Then
-                    If InitValue(1) = 0 Then
-                        Label_name_CT.Text = "霍尔电流传感器规格"
-                    Else
-                        Label_name_CT.Text = "Hall Current Sensor"
-                    End If
-                    Label_unit_CT.Text = "A"
-                    Label_range_CT.Text = "(5-6000)A"
-                End If
+                Label_unit_CT.Text = "A"
+                Label_range_CT.Text = "(5-6000)A"
             End If
 
             ' Each assignment raises ValueChanged and so refreshes the paired numeric box and
