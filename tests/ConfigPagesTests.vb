@@ -101,4 +101,18 @@ Public Class ConfigPagesTests
             f.Dispose()
         End Using
     End Sub
+
+    ' A rated current of 0 is below the slider's 5-6000: the read error box shows once, and the
+    ' page's later words still load, so closing writes them back unchanged.
+    <Fact>
+    Public Sub LoadsWordOutOfRangeKeepsTheOtherWords()
+        TestGlobals.Reset()
+        Define.IndataConfig(139) = 0
+        Dim before = Define.IndataConfig.Skip(140).Take(17).ToArray()
+        Using answer As New MsgBoxAnswer
+            Page(Of Frm_Loads)("1").Close()
+            Assert.Single(answer.Texts)
+        End Using
+        Assert.Equal(before, Define.IndataConfig.Skip(140).Take(17).ToArray())
+    End Sub
 End Class

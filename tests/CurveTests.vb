@@ -8,13 +8,8 @@ Public Class CurveTests
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(chart, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
-    <Fact>
-    Public Sub DraggingAPointChangesTheCurveWrittenOnOk()
-        TestGlobals.Reset()
-        Define.Sensor_Frm_Num = 1
-        Define.IndataConfig(165) = 1
-        Define.IndataConfig(166) = 4
-        Dim shown As Double
+    ' Opens the editor from sensor 1's page, hands it to act once it shows, then closes the page.
+    Private Shared Sub OnCurve(ByVal act As Action(Of Frm_curve))
         Dim sensor = ALC404.My.MyProject.Forms.Frm_Sensor1
         sensor.Show()
         Dim drive As New Timer With {.Interval = 100}
@@ -23,6 +18,22 @@ Public Class CurveTests
                 Dim curve = Application.OpenForms.OfType(Of Frm_curve)().FirstOrDefault()
                 If curve Is Nothing Then Return
                 drive.Stop()
+                act(curve)
+            End Sub
+        drive.Start()
+        sensor.Button_curveSet.PerformClick()
+        sensor.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DraggingAPointChangesTheCurveWrittenOnOk()
+        TestGlobals.Reset()
+        Define.Sensor_Frm_Num = 1
+        Define.IndataConfig(165) = 1
+        Define.IndataConfig(166) = 4
+        Dim shown As Double
+        OnCurve(
+            Sub(curve)
                 Dim chart = curve.AxTChart1, s = chart.Series(0)
                 ' Screen position of point 2 from the chart's own linear scale.
                 Dim px = Function(v As Double, f As Func(Of Integer, Double)) CInt((v - f(0)) / (f(1) - f(0)))
@@ -33,12 +44,23 @@ Public Class CurveTests
                 Mouse(chart, "OnMouseMove", x, y - 40)
                 Mouse(chart, "OnMouseUp", x, y - 40)
                 curve.Button_OK.PerformClick()
-            End Sub
-        drive.Start()
-        sensor.Button_curveSet.PerformClick()
-        sensor.Close()
+            End Sub)
         Assert.InRange(Define.IndataConfig(165 + 28 + 2), shown + 1, shown + 1000)
         Assert.Equal(3US, Define.IndataConfig(166))
+    End Sub
+
+    ' A user temperature curve keeps degrees below zero as signed words: it opens again, and OK
+    ' writes the same words back.
+    <Fact>
+    Public Sub UserTemperatureCurveBelowZeroOpensAgain()
+        TestGlobals.Reset()
+        Define.Sensor_Frm_Num = 1
+        Define.IndataConfig(165) = 1
+        Define.IndataConfig(166) = 3
+        Dim words() As UInt16 = {10, 20, 40, 80, 120, 160, 200, 250, 65526, 0, 10, 30, 50, 70, 90, 120}
+        words.CopyTo(Define.IndataConfig, 185)
+        OnCurve(Sub(curve) curve.Button_OK.PerformClick())
+        Assert.Equal(words, Define.IndataConfig.Skip(185).Take(16).ToArray())
     End Sub
 
 End Class

@@ -166,7 +166,9 @@ Public Class Frm_Loads
     End Function
 
     Private Sub ReadValue()
-        Try
+        ' A field that fails, such as a stored value outside its track bar's range, keeps its old
+        ' value; the read goes on with the next field, and the read-error message is shown once.
+        On Error Resume Next
             If InitValue(0) = "ALC404" Then
                 Label_range_lightNum.Text = "(1-4)"
                 TrackBar_lightNum.Maximum = 4
@@ -193,8 +195,7 @@ Public Class Frm_Loads
             End If
 
             ' Each assignment raises ValueChanged and so refreshes the paired numeric box and
-            ' label. A stored value outside the track bar's range throws, so the remaining fields
-            ' keep their old values and the read-error message is shown.
+            ' label.
             TrackBar_CT.Value = IndataConfig(138)
             TrackBar_ratedCurrent.Value = IndataConfig(139)
             TrackBar_lightNum.Value = IndataConfig(146)
@@ -240,10 +241,9 @@ Public Class Frm_Loads
             Label_value_lowFuelLevel_returnVal.Text = TrackBar_lowFuelLevel_returnVal.Value & "%"
             Label_value_lowFuelLevel_delay.Text = DisTime(TrackBar_lowFuelLevel_delay.Value, 1)
             Label_value_lowFuelLevel_lightOnNum.Text = TrackBar_lowFuelLevel_lightOnNum.Value
-        Catch ex As Exception
-            ' Any failure above lands here, and the controls may then be only partly loaded.
+        If Err.Number <> 0 Then
             MsgBox(Text & "   " + Info(info_Text.读取配置数据错误), MsgBoxStyle.OkOnly)
-        End Try
+        End If
     End Sub
 
     Private Sub WriteValue()

@@ -349,7 +349,7 @@ Public Class Frm_curve
             Else
                 For j As Byte = 0 To 7
                     ParaSet.DisCurve.Points(j).X = IndataConfig(Sensor_Addr + 20 + j)
-                    ParaSet.DisCurve.Points(j).Y = IndataConfig(Sensor_Addr + 28 + j)
+                    ParaSet.DisCurve.Points(j).Y = Cint16(IndataConfig(Sensor_Addr + 28 + j))
                 Next j
             End If
 
