@@ -8,8 +8,12 @@ Public Class CurveTests
         GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(chart, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
-    ' Opens the editor from sensor 1's page, hands it to act once it shows, then closes the page.
-    Private Shared Sub OnCurve(ByVal act As Action(Of Frm_curve))
+    ' Opens the editor from sensor 1's page, a temperature sensor on the given curve, hands it to
+    ' act once it shows, then closes the page.
+    Private Shared Sub OnCurve(ByVal curveIndex As UInt16, ByVal act As Action(Of Frm_curve))
+        Define.Sensor_Frm_Num = 1
+        Define.IndataConfig(165) = 1
+        Define.IndataConfig(166) = curveIndex
         Dim sensor = ALC404.My.MyProject.Forms.Frm_Sensor1
         sensor.Show()
         Dim drive As New Timer With {.Interval = 100}
@@ -28,11 +32,8 @@ Public Class CurveTests
     <Fact>
     Public Sub DraggingAPointChangesTheCurveWrittenOnOk()
         TestGlobals.Reset()
-        Define.Sensor_Frm_Num = 1
-        Define.IndataConfig(165) = 1
-        Define.IndataConfig(166) = 4
         Dim shown As Double
-        OnCurve(
+        OnCurve(4,
             Sub(curve)
                 Dim chart = curve.AxTChart1, s = chart.Series(0)
                 ' Screen position of point 2 from the chart's own linear scale.
@@ -54,12 +55,9 @@ Public Class CurveTests
     <Fact>
     Public Sub UserTemperatureCurveBelowZeroOpensAgain()
         TestGlobals.Reset()
-        Define.Sensor_Frm_Num = 1
-        Define.IndataConfig(165) = 1
-        Define.IndataConfig(166) = 3
         Dim words() As UInt16 = {10, 20, 40, 80, 120, 160, 200, 250, 65526, 0, 10, 30, 50, 70, 90, 120}
         words.CopyTo(Define.IndataConfig, 185)
-        OnCurve(Sub(curve) curve.Button_OK.PerformClick())
+        OnCurve(3, Sub(curve) curve.Button_OK.PerformClick())
         Assert.Equal(words, Define.IndataConfig.Skip(185).Take(16).ToArray())
     End Sub
 
